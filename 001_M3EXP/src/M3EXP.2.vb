@@ -1,0 +1,67 @@
+Imports System
+Imports System.Diagnostics
+Imports System.Runtime.InteropServices
+Imports VarApp
+Imports System.Data.OleDb
+Imports Microsoft.VisualBasic.Compatibility.VB6
+
+Partial Public Class M3EXP
+    Inherits System.Windows.Forms.Form
+
+#Region " Windows Form Designer generated code "
+
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' Components are released only on an explicit dispose, not from the finalizer; the base
+        ' call always runs.
+        If disposing Then
+            If Not (components Is Nothing) Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+
+#End Region
+
+    Public MainVersion As String = "4.1.1"
+
+    Public pers As New VarApp.Applicazione
+
+    Dim DownFlag As Boolean = False
+
+    Private DispLightColor As Color = Color.GreenYellow
+    Private DispLightColorOff As Color = Color.DarkOliveGreen
+
+    Public idecu As String = "        "
+
+    ''' <summary>
+    ''' Built once along with this form, so every use shares the same monitor window.
+    ''' </summary>
+    Private ReportForm As New DataMonitorForm
+
+    Private scanned As Boolean = False
+
+    Public diagfile As String = "diagram.pdf"
+    Public presfile As String = "presentation.swf"
+
+    ''' <summary>
+    ''' Visual Basic array bounds are upper indices, so these arrays hold 8, 6 and 16 characters.
+    ''' </summary>
+    Public SernoChar(7) As Char
+    Public InstdtChar(5) As Char
+    Public InstllChar(15) As Char
+
+End Class
