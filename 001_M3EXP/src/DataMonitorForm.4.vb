@@ -164,7 +164,7 @@ Partial Class DataMonitorForm
         Str(Position - 1) = C
     End Sub
 
-    Private Sub TXRT_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TXRT.Tick
+    Private Sub TXRT_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TransmitRetryTimer.Tick
     End Sub
 
 
@@ -184,7 +184,7 @@ Partial Class DataMonitorForm
         SendDataTimer.Enabled = False
     End Sub
 
-    Private Sub fupt_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fupt.Tick
+    Private Sub fupt_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirmwareUpdateTimer.Tick
     End Sub
 
     Private Sub newuptime_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles newuptime.Tick
@@ -206,7 +206,7 @@ Partial Class DataMonitorForm
         EepromUpdateFlag.Checked = True
         Uploader.upldt.Enabled = True
         eeupframe.Checked = True
-        Uploader.iddt.Checked = True
+        Uploader.InstDateCheckBox.Checked = True
         ' Disabled here so the upload setup runs once per newinst call.
         newuptime.Enabled = False
         uppass.Checked = True

@@ -145,10 +145,10 @@ Partial Public Class M3EXP
     ''' Read and Write buttons that WriteButton_Click turned off.
     ''' </summary>
     Private Sub readtime_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        dtREP.Aggiorna_stringa_install()
-        dtREP.Aggiorna_stringa_id()
-        dtREP.Aggiorna_stringa_hwv()
-        dtREP.Aggiorna_stringa_swv()
+        DataMonitorForm.Aggiorna_stringa_install()
+        DataMonitorForm.Aggiorna_stringa_id()
+        DataMonitorForm.Aggiorna_stringa_hwv()
+        DataMonitorForm.Aggiorna_stringa_swv()
         readtime.Enabled = False
         ' usst bit 1 drives presscomm and bit 0 drives ssound. 255 sets both. Any other value
         ' leaves both checkboxes as they are.
@@ -229,27 +229,27 @@ errore:
         ' Both packet counters restart every tick, so each percentage covers one tick only.
         SuccessPack = "0"
         FailedPack = "0"
-        If dtREP.IniettoreBenzina(0) Then
+        If DataMonitorForm.IniettoreBenzina(0) Then
             Injector1Led.Image = My.Resources.led_piccolo_verde
         Else
             Injector1Led.Image = My.Resources.led_piccolo_grigio
         End If
-        If dtREP.IniettoreBenzina(1) Then
+        If DataMonitorForm.IniettoreBenzina(1) Then
             Injector2Led.Image = My.Resources.led_piccolo_verde
         Else
             Injector2Led.Image = My.Resources.led_piccolo_grigio
         End If
-        If dtREP.IniettoreBenzina(2) Then
+        If DataMonitorForm.IniettoreBenzina(2) Then
             Injector3Led.Image = My.Resources.led_piccolo_verde
         Else
             Injector3Led.Image = My.Resources.led_piccolo_grigio
         End If
-        If dtREP.IniettoreBenzina(3) Then
+        If DataMonitorForm.IniettoreBenzina(3) Then
             Injector4Led.Image = My.Resources.led_piccolo_verde
         Else
             Injector4Led.Image = My.Resources.led_piccolo_grigio
         End If
-        If dtREP.IniettoreBenzina(4) Then
+        If DataMonitorForm.IniettoreBenzina(4) Then
             Injector5Led.Image = My.Resources.led_piccolo_verde
         Else
             Injector5Led.Image = My.Resources.led_piccolo_grigio
@@ -258,6 +258,16 @@ errore:
         ToolStripStatusLabel4.Text = Format(Now, "dd/MM/yyyy")
         ' hh is the 12-hour hour.
         ToolStripStatusLabel5.Text = Format(Now, "hh:mm.ss")
+    End Sub
+    ''' <summary>
+    ''' Sets the line-ready LEDs g1s to g4s from the flags that address 161 decodes, as CensVel_Tick
+    ''' sets the injector LEDs. a and b are not used.
+    ''' </summary>
+    Sub aggiorna_pilot(ByVal a As Integer, ByVal b As Integer)
+        If DataMonitorForm.ExpectLn1R Then g1s.Image = My.Resources.led_piccolo_verde Else g1s.Image = My.Resources.led_piccolo_grigio
+        If DataMonitorForm.ExpectLn2R Then g2s.Image = My.Resources.led_piccolo_verde Else g2s.Image = My.Resources.led_piccolo_grigio
+        If DataMonitorForm.ExpectLn3R Then g3s.Image = My.Resources.led_piccolo_verde Else g3s.Image = My.Resources.led_piccolo_grigio
+        If DataMonitorForm.ExpectLn4R Then g4s.Image = My.Resources.led_piccolo_verde Else g4s.Image = My.Resources.led_piccolo_grigio
     End Sub
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         meckstyle(sender)
@@ -282,11 +292,11 @@ errore:
     Private Sub WriteButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WriteButton.Click
         WriteButton.Enabled = False
         ReadButton.Enabled = False
-        dtREP.UPLOADSTART.Enabled = True
+        DataMonitorForm.UPLOADSTART.Enabled = True
 
     End Sub
     Private Sub ReadButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReadButton.Click
-        dtREP.ReadWait.Enabled = True
+        DataMonitorForm.ReadWait.Enabled = True
     End Sub
     Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
 
@@ -359,7 +369,7 @@ errore:
     ''' </summary>
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Timer2.Enabled = False
-        dtREP.ReadWait.Enabled = True
+        DataMonitorForm.ReadWait.Enabled = True
     End Sub
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
@@ -377,12 +387,12 @@ errore:
     End Sub
 
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        dtREP.outv.Text = "45"
+        DataMonitorForm.OutputVoltageText.Text = "45"
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        dtREP.outv.Text = "16"
+        DataMonitorForm.OutputVoltageText.Text = "16"
     End Sub
 
     Private Sub LinkLabel5_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)

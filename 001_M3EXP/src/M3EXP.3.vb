@@ -25,22 +25,22 @@ Partial Public Class M3EXP
                     ' Each reading becomes a percent of its configured range, e.g. MapMin 0,
                     ' MapMax 2.5 and Mapv 1.25 give 50. A zero-width range divides by zero and is
                     ' swallowed by the Catch below.
-                    Chart2.Value(0, Chart2.NValues - 1) = (dtREP.Mapv - M3EXP_core.MapMin) / ((M3EXP_core.MapMax - M3EXP_core.MapMin) / 100)
-                    Chart2.Value(1, Chart2.NValues - 1) = (dtREP.Pgas - M3EXP_core.PrailMin) / ((M3EXP_core.PrailMax - M3EXP_core.PrailMin) / 100)
+                    Chart2.Value(0, Chart2.NValues - 1) = (DataMonitorForm.MapVoltage - M3EXP_core.MapMin) / ((M3EXP_core.MapMax - M3EXP_core.MapMin) / 100)
+                    Chart2.Value(1, Chart2.NValues - 1) = (DataMonitorForm.Pgas - M3EXP_core.PrailMin) / ((M3EXP_core.PrailMax - M3EXP_core.PrailMin) / 100)
 
 
-                    Chart2.Value(2, Chart2.NValues - 1) = (dtREP.TGas - M3EXP_core.TempMin) / ((M3EXP_core.TempMax - M3EXP_core.TempMin) / 100)
-                    Chart2.Value(3, Chart2.NValues - 1) = (dtREP.TWat - M3EXP_core.TempMin) / ((M3EXP_core.TempMax - M3EXP_core.TempMin) / 100)
+                    Chart2.Value(2, Chart2.NValues - 1) = (DataMonitorForm.GasTemperature - M3EXP_core.TempMin) / ((M3EXP_core.TempMax - M3EXP_core.TempMin) / 100)
+                    Chart2.Value(3, Chart2.NValues - 1) = (DataMonitorForm.WaterTemperature - M3EXP_core.TempMin) / ((M3EXP_core.TempMax - M3EXP_core.TempMin) / 100)
 
                     ' Injection times are plotted as value / 0.3, so 15 plots at 50.
-                    Chart2.Value(4, Chart2.NValues - 1) = dtREP.TjPet / 0.3
+                    Chart2.Value(4, Chart2.NValues - 1) = DataMonitorForm.PetrolInjectionTemp / 0.3
 
-                    Chart2.Value(5, Chart2.NValues - 1) = dtREP.TjGas / 0.3
+                    Chart2.Value(5, Chart2.NValues - 1) = DataMonitorForm.GasInjectionTemp / 0.3
 
                     ' Lambda arrives in mV and LambdaMin/LambdaMax are in volts, hence / 1000
                     ' before scaling. With range 0..1, 450 mV plots at 45.
-                    Chart2.Value(6, Chart2.NValues - 1) = ((dtREP.Lambda1 / 1000) - M3EXP_core.LambdaMin) / ((M3EXP_core.LambdaMax - M3EXP_core.LambdaMin) / 100)
-                    Chart2.Value(7, Chart2.NValues - 1) = ((dtREP.Lambda2 / 1000) - M3EXP_core.LambdaMin) / ((M3EXP_core.LambdaMax - M3EXP_core.LambdaMin) / 100)
+                    Chart2.Value(6, Chart2.NValues - 1) = ((DataMonitorForm.Lambda1 / 1000) - M3EXP_core.LambdaMin) / ((M3EXP_core.LambdaMax - M3EXP_core.LambdaMin) / 100)
+                    Chart2.Value(7, Chart2.NValues - 1) = ((DataMonitorForm.Lambda2 / 1000) - M3EXP_core.LambdaMin) / ((M3EXP_core.LambdaMax - M3EXP_core.LambdaMin) / 100)
 
 
                     ' Shifts every series one slot left so the chart scrolls. Series indexes 0..7
@@ -69,18 +69,18 @@ Partial Public Class M3EXP
                     ' point at index 0.
                     Chart2.NValues = 1
 
-                    Chart2.Value(0, 0) = (dtREP.Mapv - M3EXP_core.MapMin) / ((M3EXP_core.MapMax - M3EXP_core.MapMin) / 100)
-                    Chart2.Value(1, 0) = (dtREP.Pgas - M3EXP_core.PrailMin) / ((M3EXP_core.PrailMax - M3EXP_core.PrailMin) / 100)
+                    Chart2.Value(0, 0) = (DataMonitorForm.MapVoltage - M3EXP_core.MapMin) / ((M3EXP_core.MapMax - M3EXP_core.MapMin) / 100)
+                    Chart2.Value(1, 0) = (DataMonitorForm.Pgas - M3EXP_core.PrailMin) / ((M3EXP_core.PrailMax - M3EXP_core.PrailMin) / 100)
 
-                    Chart2.Value(2, 0) = (dtREP.TGas - M3EXP_core.TempMin) / ((M3EXP_core.TempMax - M3EXP_core.TempMin) / 100)
-                    Chart2.Value(3, 0) = (dtREP.TWat - M3EXP_core.TempMin) / ((M3EXP_core.TempMax - M3EXP_core.TempMin) / 100)
+                    Chart2.Value(2, 0) = (DataMonitorForm.GasTemperature - M3EXP_core.TempMin) / ((M3EXP_core.TempMax - M3EXP_core.TempMin) / 100)
+                    Chart2.Value(3, 0) = (DataMonitorForm.WaterTemperature - M3EXP_core.TempMin) / ((M3EXP_core.TempMax - M3EXP_core.TempMin) / 100)
 
-                    Chart2.Value(4, 0) = dtREP.TjPet / 0.3
-                    Chart2.Value(5, 0) = dtREP.TjGas / 0.3
+                    Chart2.Value(4, 0) = DataMonitorForm.PetrolInjectionTemp / 0.3
+                    Chart2.Value(5, 0) = DataMonitorForm.GasInjectionTemp / 0.3
 
 
-                    Chart2.Value(6, Chart2.NValues - 1) = ((dtREP.Lambda1 / 1000) - M3EXP_core.LambdaMin) / ((M3EXP_core.LambdaMax - M3EXP_core.LambdaMin) / 100)
-                    Chart2.Value(7, Chart2.NValues - 1) = ((dtREP.Lambda2 / 1000) - M3EXP_core.LambdaMin) / ((M3EXP_core.LambdaMax - M3EXP_core.LambdaMin) / 100)
+                    Chart2.Value(6, Chart2.NValues - 1) = ((DataMonitorForm.Lambda1 / 1000) - M3EXP_core.LambdaMin) / ((M3EXP_core.LambdaMax - M3EXP_core.LambdaMin) / 100)
+                    Chart2.Value(7, Chart2.NValues - 1) = ((DataMonitorForm.Lambda2 / 1000) - M3EXP_core.LambdaMin) / ((M3EXP_core.LambdaMax - M3EXP_core.LambdaMin) / 100)
 
                     Chart2.Refresh()
                 Catch
@@ -95,8 +95,8 @@ Partial Public Class M3EXP
         Butup = "[     ]"
 
         Butdwn = "[     ]"
-        ebutdwn = dtREP.Lambda1
-        ebutup = dtREP.Lambda2
+        ebutdwn = DataMonitorForm.Lambda1
+        ebutup = DataMonitorForm.Lambda2
 
         ' The threshold step is LambdaMax * 200 mV; with LambdaMax 1 the marks are 0, 200, 400,
         ' 600 and 800 mV. Later lines override earlier ones, so the highest threshold passed sets
@@ -114,8 +114,8 @@ Partial Public Class M3EXP
         If ebutup > ((M3EXP_core.LambdaMax / 0.005) * 4) Then Butup = "[    " & ChrW(9617) & "]"
 
 
-        Label7.Text = "O2 -1 " & Format(dtREP.Lambda1, "0000") & " mV " & Butdwn & ""
-        Label8.Text = "O2 -2 " & Format(dtREP.Lambda2, "0000") & " mV " & Butup & ""
+        Label7.Text = "O2 -1 " & Format(DataMonitorForm.Lambda1, "0000") & " mV " & Butdwn & ""
+        Label8.Text = "O2 -2 " & Format(DataMonitorForm.Lambda2, "0000") & " mV " & Butup & ""
 
         ' Above 1.3 V the lambda range widens to 5. Nothing here narrows it again, so the scale
         ' stays wide for later samples.
@@ -356,7 +356,7 @@ Partial Public Class M3EXP
 
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        dtREP.outv.Text = "16"
+        DataMonitorForm.OutputVoltageText.Text = "16"
     End Sub
     Private Sub CheckBox_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
         GestisciStrumenti()

@@ -324,7 +324,7 @@ Module M3EXP_core
             a.WriteLine(M3EXP.CheckBox15.Checked)
             a.WriteLine(M3EXP.CheckBox16.Checked)
             a.WriteLine(M3EXP.RadioButton1.Checked)
-            a.WriteLine(dtREP.SendDataTimer.Interval)
+            a.WriteLine(DataMonitorForm.SendDataTimer.Interval)
         Catch
         Finally
             a.Close()
@@ -362,7 +362,7 @@ Module M3EXP_core
                     M3EXP.CheckBox16.Checked = a.ReadLine()
                     M3EXP.RadioButton1.Checked = a.ReadLine()
                     ' Timer.Interval rejects values below 1, which also ends the read here.
-                    dtREP.SendDataTimer.Interval = a.ReadLine()
+                    DataMonitorForm.SendDataTimer.Interval = a.ReadLine()
                 Catch
                 Finally
                     a.Close()
@@ -441,8 +441,8 @@ Module M3EXP_core
         ' is queued at a time. eeupdc picks the field: 1 swap temperature at address 1, 2 cold
         ' temperature at 2, 3 user byte at 16, 4 compresst at 17, 5 comdepresst at 18, 6 tacp at
         ' 19. Each _tx moves eeupdc to the next step.
-        If dtREP.eeupflag.Checked = True Then Exit Sub
-        Select Case dtREP.eeupdc.Text
+        If DataMonitorForm.EepromUpdateFlag.Checked = True Then Exit Sub
+        Select Case DataMonitorForm.EepromUpDataCount.Text
             Case 1
                 ttres_tx()
                 Languages.TempCommTest = M3EXP.Tswap
@@ -465,7 +465,7 @@ Module M3EXP_core
             Case 6
                 acompress_tx()
                 Languages.PressACommTest = M3EXP.Pacv
-                dtREP.ReadWait.Enabled = True
+                DataMonitorForm.ReadWait.Enabled = True
 
 
                 Dim tsw, tsc, pgas, pdgas, pac As Object
@@ -478,70 +478,70 @@ Module M3EXP_core
             ' Any other step, 0 included, parks the cycle at 0. Nothing is queued until eeupdc is
             ' set to 1 again.
             Case Else
-                dtREP.eeupdc.Text = 0
+                DataMonitorForm.EepromUpDataCount.Text = 0
 
         End Select
     End Sub
     Public Sub ttres_tx()
-        dtREP.eadd.Text = "1"
+        DataMonitorForm.EraseAddressText.Text = "1"
         M3EXP.Tswap = Val(M3EXP.SwapTemperatureCombo.Text)
         Dim pp As Integer = SetTemp(M3EXP.Tswap)
-        dtREP.edt.Text = pp
-        dtREP.eeupflag.Checked = True
-        dtREP.eeupdc.Text = "2"
+        DataMonitorForm.EditText.Text = pp
+        DataMonitorForm.EepromUpdateFlag.Checked = True
+        DataMonitorForm.EepromUpDataCount.Text = "2"
 
     End Sub
     '****************
     Public Sub tcold_tx()
-        dtREP.eadd.Text = "2"
+        DataMonitorForm.EraseAddressText.Text = "2"
         M3EXP.Tcold = Val(M3EXP.ColdTemperatureCombo.Text)
         Dim pp As Integer = SetTemp(M3EXP.Tcold)
-        dtREP.edt.Text = pp
-        dtREP.eeupflag.Checked = True
-        dtREP.eeupdc.Text = "3"
+        DataMonitorForm.EditText.Text = pp
+        DataMonitorForm.EepromUpdateFlag.Checked = True
+        DataMonitorForm.EepromUpDataCount.Text = "3"
     End Sub
     '*****************
     Public Sub user_set()
         ' usbyte runs first, so edt gets the byte built from the current controls.
         Call usbyte()
-        dtREP.eadd.Text = "16"
-        dtREP.edt.Text = M3EXP.usst
-        Dim pp As Integer = CInt(dtREP.edt.Text)
+        DataMonitorForm.EraseAddressText.Text = "16"
+        DataMonitorForm.EditText.Text = M3EXP.usst
+        Dim pp As Integer = CInt(DataMonitorForm.EditText.Text)
 
-        dtREP.eeupflag.Checked = True
-        dtREP.eeupdc.Text = "4"
+        DataMonitorForm.EepromUpdateFlag.Checked = True
+        DataMonitorForm.EepromUpDataCount.Text = "4"
     End Sub
 
     '*****************
     Public Sub pressup_tx()
-        dtREP.eadd.Text = "17"
+        DataMonitorForm.EraseAddressText.Text = "17"
         Dim adc As Integer = GetADCValFromPress(M3EXP.compresst.Text)
         Dim pressval
         pressval = GetPressFromADCVal(adc)
-        dtREP.edt.Text = adc
-        dtREP.eeupflag.Checked = True
-        dtREP.eeupdc.Text = "5"
+        DataMonitorForm.EditText.Text = adc
+        DataMonitorForm.EepromUpdateFlag.Checked = True
+        DataMonitorForm.EepromUpDataCount.Text = "5"
     End Sub
     Public Sub depressup_tx()
-        dtREP.eadd.Text = "18"
+        DataMonitorForm.EraseAddressText.Text = "18"
         Dim adc As Integer = GetADCValFromPress(M3EXP.comdepresst.Text)
         Dim pressval
-        dtREP.edt.Text = adc
-        dtREP.eeupflag.Checked = True
-        dtREP.eeupdc.Text = "6"
+        DataMonitorForm.EditText.Text = adc
+        DataMonitorForm.EepromUpdateFlag.Checked = True
+        DataMonitorForm.EepromUpDataCount.Text = "6"
     End Sub
     Public Sub acompress_tx()
-        dtREP.eadd.Text = "19"
+        DataMonitorForm.EraseAddressText.Text = "19"
         Dim adc As Integer
         ' An empty field writes 0. Otherwise the value is offset by 1 before conversion: "0.5"
         ' becomes 1.5, so k = 150 and the count is 116.
         If M3EXP.tacp.Text = "" Then adc = 0 Else adc = GetADCValFromPress(CDbl(M3EXP.tacp.Text) + 1)
-        dtREP.edt.Text = adc
-        dtREP.eeupflag.Checked = True
-        dtREP.eeupdc.Text = "1"
+        DataMonitorForm.EditText.Text = adc
+        DataMonitorForm.EepromUpdateFlag.Checked = True
+        DataMonitorForm.EepromUpDataCount.Text = "1"
         ' Going back to step 1 with eeupframe cleared means eeup_protocol stops calling all_upload
         ' after this last byte. The buttons turned off by ReadParam come back on here.
-        dtREP.eeupframe.Checked = False
+        DataMonitorForm.eeupframe.Checked = False
         M3EXP.WriteButton.Enabled = True
         M3EXP.ReadButton.Enabled = True
     End Sub
@@ -550,37 +550,37 @@ Module M3EXP_core
     ''' data from edt. Each call moves on by one value, and only when outv is back to "" or "0".
     ''' </summary>
     Public Sub eeup_protocol()
-        Select Case dtREP.outv.Text
+        Select Case DataMonitorForm.OutputVoltageText.Text
             Case "", "0"
                 M3EXP.intmon2.Text = "WRITING.."
                 ' Text += 1 adds as a number, so "2" becomes 3. Any step outside 2 to 4 starts the
                 ' sequence with "12".
-                dtREP.eeupstep.Text += 1
-                Select Case dtREP.eeupstep.Text
+                DataMonitorForm.eeupstep.Text += 1
+                Select Case DataMonitorForm.eeupstep.Text
                     Case 2
-                        dtREP.outv.Text = dtREP.eadd.Text
+                        DataMonitorForm.OutputVoltageText.Text = DataMonitorForm.EraseAddressText.Text
                     Case 3
-                        dtREP.outv.Text = "15"
+                        DataMonitorForm.OutputVoltageText.Text = "15"
                     Case 4
-                        dtREP.outv.Text = dtREP.edt.Text
+                        DataMonitorForm.OutputVoltageText.Text = DataMonitorForm.EditText.Text
                         ' Clearing eeupflag lets all_upload or idupload, called just below, queue
                         ' the next byte in eadd and edt while outv still holds this data value.
-                        dtREP.eeupstep.Text = "0"
-                        dtREP.eeupflag.Checked = 0
+                        DataMonitorForm.eeupstep.Text = "0"
+                        DataMonitorForm.EepromUpdateFlag.Checked = 0
                     Case Else
-                        dtREP.outv.Text = "12"
+                        DataMonitorForm.OutputVoltageText.Text = "12"
                 End Select
 
             ' If the last value is still in outv, the step count drops to 0, so the next free call
             ' restarts the byte from "12" instead of resuming.
             Case Else
-                dtREP.eeupstep.Text = 0
+                DataMonitorForm.eeupstep.Text = 0
 
         End Select
         ' With UPLOADTYPEID False the settings frame runs, and only while eeupframe is checked.
         ' With True, idupload runs on every call.
         If M3EXP.UPLOADTYPEID = False Then
-            If dtREP.eeupframe.Checked = True Then Call all_upload()
+            If DataMonitorForm.eeupframe.Checked = True Then Call all_upload()
 
         Else
             Call idupload()
@@ -595,7 +595,7 @@ Module M3EXP_core
     ''' </summary>
     Public Sub idupload()
 
-        If dtREP.eeupflag.Checked = False Then
+        If DataMonitorForm.EepromUpdateFlag.Checked = False Then
             Uploader.ecount += 1
 
             Select Case Uploader.statstep.Text
@@ -614,27 +614,27 @@ Module M3EXP_core
     End Sub
     Public Sub id(ByVal i As Integer)
         Try
-            If Uploader.idck.Checked = True Then
+            If Uploader.SerialCheckBox.Checked = True Then
                 ' Each character code goes to address stadd + i - 1, and the phase ends at address
                 ' spadd + 1. Past the end of IDECU, Mid gives "" and Asc throws, so the Catch ends
                 ' the phase early. With idck unchecked the phase is skipped at once.
-                dtREP.edt.Text = Asc(Mid(Uploader.IDECU, i, 1))
-                dtREP.eeupflag.Checked = True
-                dtREP.eadd.Text = (Uploader.stadd + (i - 1))
+                DataMonitorForm.EditText.Text = Asc(Mid(Uploader.IDECU, i, 1))
+                DataMonitorForm.EepromUpdateFlag.Checked = True
+                DataMonitorForm.EraseAddressText.Text = (Uploader.stadd + (i - 1))
 
-                If dtREP.eadd.Text <> (Uploader.spadd + 1) Then Exit Sub
+                If DataMonitorForm.EraseAddressText.Text <> (Uploader.spadd + 1) Then Exit Sub
             End If
 
-            dtREP.eeupframe.Checked = False
+            DataMonitorForm.eeupframe.Checked = False
             ' ecount goes back to 0, so the next phase starts again at stadd.
             Uploader.ecount = 0
-            dtREP.eadd.Text = 0
+            DataMonitorForm.EraseAddressText.Text = 0
             Uploader.statstep.Text += 1
 
         Catch
-            dtREP.eeupframe.Checked = False
+            DataMonitorForm.eeupframe.Checked = False
             Uploader.ecount = 0
-            dtREP.eadd.Text = 0
+            DataMonitorForm.EraseAddressText.Text = 0
             Uploader.statstep.Text += 1
 
         End Try
@@ -645,21 +645,21 @@ Module M3EXP_core
     ''' </summary>
     Public Sub instid(ByVal i As Integer)
         Try
-            dtREP.eeupflag.Checked = True
-            dtREP.eadd.Text = (Uploader.stadd + (i - 1))
-            dtREP.edt.Text = Asc(Mid(Uploader.IDinst, i, 1))
-            If dtREP.eadd.Text = (Uploader.spadd + 1) Then
-                dtREP.eeupframe.Checked = False
+            DataMonitorForm.EepromUpdateFlag.Checked = True
+            DataMonitorForm.EraseAddressText.Text = (Uploader.stadd + (i - 1))
+            DataMonitorForm.EditText.Text = Asc(Mid(Uploader.IDinst, i, 1))
+            If DataMonitorForm.EraseAddressText.Text = (Uploader.spadd + 1) Then
+                DataMonitorForm.eeupframe.Checked = False
                 Uploader.ecount = 0
-                dtREP.eadd.Text = 0
+                DataMonitorForm.EraseAddressText.Text = 0
                 Uploader.statstep.Text += 1
 
             End If
         Catch
-            dtREP.eeupframe.Checked = False
+            DataMonitorForm.eeupframe.Checked = False
             Uploader.ecount = 0
-            dtREP.eadd.Text = 0
-            dtREP.edt.Text = 0
+            DataMonitorForm.EraseAddressText.Text = 0
+            DataMonitorForm.EditText.Text = 0
             Uploader.statstep.Text += 1
 
         End Try
@@ -668,9 +668,9 @@ Module M3EXP_core
 
     Public Sub data(ByVal i As Integer)
         Try
-            If Uploader.iddt.Checked = True Then
-                dtREP.eeupflag.Checked = True
-                dtREP.eadd.Text = (Uploader.stadd + (i - 1))
+            If Uploader.InstDateCheckBox.Checked = True Then
+                DataMonitorForm.EepromUpdateFlag.Checked = True
+                DataMonitorForm.EraseAddressText.Text = (Uploader.stadd + (i - 1))
                 Dim station As String
                 Dim value As Integer
                 station = Uploader.Datainst
@@ -678,17 +678,17 @@ Module M3EXP_core
                 ' and 7 for i = 1 to 3. Past the end, Mid gives "" and Val gives 0, so this phase
                 ' pads with zeros up to spadd instead of stopping.
                 value = Val(Mid(station, (i * 2) - 1, 2))
-                dtREP.edt.Text = value
-                If dtREP.eadd.Text <> (Uploader.spadd + 1) Then Exit Sub
+                DataMonitorForm.EditText.Text = value
+                If DataMonitorForm.EraseAddressText.Text <> (Uploader.spadd + 1) Then Exit Sub
             End If
-            dtREP.eeupframe.Checked = False
+            DataMonitorForm.eeupframe.Checked = False
             Uploader.ecount = 0
-            dtREP.eadd.Text = 0
+            DataMonitorForm.EraseAddressText.Text = 0
             Uploader.statstep.Text += 1
         Catch
-            dtREP.eeupframe.Checked = False
+            DataMonitorForm.eeupframe.Checked = False
             Uploader.ecount = 0
-            dtREP.eadd.Text = 0
+            DataMonitorForm.EraseAddressText.Text = 0
             Uploader.statstep.Text += 1
         End Try
     End Sub
@@ -728,7 +728,7 @@ Module M3EXP_core
         M3EXP.readtime.Enabled = False
         M3EXP.WriteButton.Enabled = False
         M3EXP.ReadButton.Enabled = False
-        dtREP.outv.Text = 52
+        DataMonitorForm.OutputVoltageText.Text = 52
         M3EXP.idecu = "        "
         M3EXP.serno.Text = "-"
         M3EXP.instdt.Text = "-"

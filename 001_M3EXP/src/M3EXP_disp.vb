@@ -19,7 +19,7 @@ Partial Public Class M3EXP
 
         If connect.Checked Then
             If PortID.Text = "AUTO" Then
-                dtREP.searchcom(1)
+                DataMonitorForm.searchcom(1)
                 PortID.SelectedIndex = 0
             Else
                 For CONTEGGIO = 0 To Registry.LocalMachine.OpenSubKey("HARDWARE\DEVICEMAP\SERIALCOMM", False).ValueCount - 1 'legge numero porte disponibili in sistema
@@ -33,12 +33,12 @@ Partial Public Class M3EXP
                     portN(CONTEGGIO) = PortNumber
                 Next CONTEGGIO
                 If PortID.SelectedIndex > 0 Then
-                    dtREP.co.CommPort = portN(PortID.SelectedIndex - 1)
-                    dtREP.co.PortOpen = True
+                    DataMonitorForm.CommPort.CommPort = portN(PortID.SelectedIndex - 1)
+                    DataMonitorForm.CommPort.PortOpen = True
                 End If
             End If
             ' The timers start only if a port actually opened. The buttons are enabled either way.
-            If dtREP.co.PortOpen Then
+            If DataMonitorForm.CommPort.PortOpen Then
                 Monitors(True)
                 Timer1.Enabled = True
                 CensVel.Enabled = True
@@ -55,7 +55,7 @@ Partial Public Class M3EXP
             INTMON.Tag = "Disconnected"
             intmon2.Text = ""
             ' The port is closed only after the timers stop, so no tick reads while it is closing.
-            dtREP.co.PortOpen = False
+            DataMonitorForm.CommPort.PortOpen = False
             ReadButton.Enabled = False
             WriteButton.Enabled = False
             M3EXP_core.DisConnectionLog()
@@ -69,15 +69,15 @@ Partial Public Class M3EXP
         If ReadButton.Enabled Then
 
             ' The dial reads in hundreds, so 3000 rpm shows as 30.
-            contagiri.Needle.Value = dtREP.RPM / 100
-            RpmLabel.Text = dtREP.RPM
-            Label10.Text = dtREP.RPM
-            Label13.Text = Format(dtREP.TjPet, "0.0")
+            contagiri.Needle.Value = DataMonitorForm.RPM / 100
+            RpmLabel.Text = DataMonitorForm.RPM
+            Label10.Text = DataMonitorForm.RPM
+            Label13.Text = Format(DataMonitorForm.PetrolInjectionTemp, "0.0")
             Dim mybarvalue As Integer
             Try
                 ' The slider shows GasTrim negated in tenths, so 1.5 maps to -15. Out-of-range
                 ' values are clamped, and a bad value leaves the slider unchanged.
-                mybarvalue = -(dtREP.GasTrim * 10)
+                mybarvalue = -(DataMonitorForm.GasTrim * 10)
                 If mybarvalue < TrackBar1.Maximum Then
                     If mybarvalue > TrackBar1.Minimum Then
                         TrackBar1.Value = mybarvalue
@@ -90,28 +90,28 @@ Partial Public Class M3EXP
             Catch ex As Exception
             End Try
             If CheckBox9.Checked Then
-                manometro_map.Needle.Value = Convert.ToDouble(dtREP.Mapv)
-                MapPressureLabel.Text = Format(dtREP.Mapv, "0.00") & " Bar"
+                manometro_map.Needle.Value = Convert.ToDouble(DataMonitorForm.MapVoltage)
+                MapPressureLabel.Text = Format(DataMonitorForm.MapVoltage, "0.00") & " Bar"
             End If
             If CheckBox10.Checked Then
-                manometro_gas.Needle.Value = Convert.ToDouble(dtREP.Pgas)
-                epgas.Text = Format(dtREP.Pgas, "0.00") & " Bar"
+                manometro_gas.Needle.Value = Convert.ToDouble(DataMonitorForm.Pgas)
+                epgas.Text = Format(DataMonitorForm.Pgas, "0.00") & " Bar"
             End If
 
             If CheckBox16.Checked Then
-                Termometro_acqua.Needle.Value = Convert.ToDouble(dtREP.TWat)
-                etrid.Text = dtREP.TWat & "°C"
+                Termometro_acqua.Needle.Value = Convert.ToDouble(DataMonitorForm.WaterTemperature)
+                etrid.Text = DataMonitorForm.WaterTemperature & "°C"
             End If
             If CheckBox15.Checked Then
-                termometro_gas.Needle.Value = Convert.ToDouble(dtREP.TGas)
-                etgas.Text = dtREP.TGas & "°C"
+                termometro_gas.Needle.Value = Convert.ToDouble(DataMonitorForm.GasTemperature)
+                etgas.Text = DataMonitorForm.GasTemperature & "°C"
             End If
             If CheckBox12.Checked Then chart1_ref()
-            Labeltpet.Text = Format(dtREP.TjPet, "0.0")
-            If dtREP.xgpls Then
-                Labeltgas.Text = Format(dtREP.TjGas, "0.0")
-                Label19.Text = Format(dtREP.GasTrim, "0.0")
-                Label20.Text = Format(dtREP.GasTrim, "0.0")
+            Labeltpet.Text = Format(DataMonitorForm.PetrolInjectionTemp, "0.0")
+            If DataMonitorForm.ExpectGpls Then
+                Labeltgas.Text = Format(DataMonitorForm.GasInjectionTemp, "0.0")
+                Label19.Text = Format(DataMonitorForm.GasTrim, "0.0")
+                Label20.Text = Format(DataMonitorForm.GasTrim, "0.0")
                 Label19.BackColor = DispLightColor
                 Button1.Enabled = False
             Else
@@ -142,7 +142,7 @@ Partial Public Class M3EXP
                         ComCharStep = 0
                 End Select
                 INTMON.Text = Languages.GetWord("Connected") & " " & ComChar
-                intmon2.Text = "COM" & dtREP.co.CommPort & vbCrLf & IntSpeed & CMSTAT & vbCrLf & utente
+                intmon2.Text = "COM" & DataMonitorForm.CommPort.CommPort & vbCrLf & IntSpeed & CMSTAT & vbCrLf & utente
             End If
         End If
     End Sub
@@ -156,8 +156,8 @@ Partial Public Class M3EXP
         Dim idx As Short
         Try
             ritardo = 2
-            tpetVal = dtREP.TjPet * 10
-            tgasval = dtREP.TjGas * 10
+            tpetVal = DataMonitorForm.PetrolInjectionTemp * 10
+            tgasval = DataMonitorForm.GasInjectionTemp * 10
             sezione = Chart1.NValues
             Dim sezjet As Integer, sezpet As Short
             ' TjPet is in milliseconds, so tpetVal is in tenths. For example, 3.5 ms gives 35, and
@@ -165,7 +165,7 @@ Partial Public Class M3EXP
             sezpet = tpetVal / ritardo
 
             Dim rpms As Integer
-            rpms = dtREP.RPM
+            rpms = DataMonitorForm.RPM
             ' A stopped engine reports 0 rpm, and the division below would then fail.
             If rpms = 0 Then rpms = 1
             ' Each chart point covers ritardo (2) tenths of a millisecond, so 1,200,000 / rpm / 2
@@ -192,7 +192,7 @@ Partial Public Class M3EXP
             ' last values.
             Dim pos(1, 800) As Integer
             'CALCOLO POS JET ALTO
-            If dtREP.xgpls Then
+            If DataMonitorForm.ExpectGpls Then
                 gas = 9
                 pet = 7
                 puntigas = 6

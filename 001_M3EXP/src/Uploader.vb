@@ -50,9 +50,9 @@ Public Class Uploader
         stadd = 248
         spadd = 255
 
-        dtREP.eeupflag.Checked = True
+        DataMonitorForm.EepromUpdateFlag.Checked = True
         upldt.Enabled = True
-        dtREP.eeupframe.Checked = True
+        DataMonitorForm.eeupframe.Checked = True
 
     End Sub
 
@@ -63,7 +63,7 @@ Public Class Uploader
         spadd = 239
 
         upldt.Enabled = True
-        dtREP.eeupframe.Checked = True
+        DataMonitorForm.eeupframe.Checked = True
 
     End Sub
 
@@ -74,7 +74,7 @@ Public Class Uploader
         spadd = 243
 
         upldt.Enabled = True
-        dtREP.eeupframe.Checked = True
+        DataMonitorForm.eeupframe.Checked = True
     End Sub
 
     Public Sub verifica()
@@ -125,7 +125,7 @@ Public Class Uploader
                 M3EXP.WriteButton.Enabled = True
                 M3EXP.ReadButton.Enabled = True
                 M3EXP.Timer1.Enabled = True
-                dtREP.ReadWait.Enabled = True
+                DataMonitorForm.ReadWait.Enabled = True
 
         End Select
 

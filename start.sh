@@ -1,0 +1,10 @@
+#!/usr/bin/env bash
+# Builds the program if needed and starts it under Mono, on $DISPLAY or under Xvfb when there is none.
+set -euo pipefail
+cd "$(dirname "$0")"
+command -v mono >/dev/null || { apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq mono-complete xvfb xauth socat >/dev/null; }
+out=001_M3EXP/src/bin/Debug/net48
+dotnet build 001_M3EXP/src/M3EXP.vbproj -nologo -v q
+cd "$out"
+export MONO_IOMAP=all
+if [ -n "${DISPLAY:-}" ]; then mono M3EXP.exe; else xvfb-run -a -s "-screen 0 1280x1024x24" mono M3EXP.exe; fi
