@@ -6,5 +6,5 @@ command -v mono >/dev/null || { apt-get update -qq && DEBIAN_FRONTEND=noninterac
 out=001_M3EXP/src/bin/Debug/net48
 dotnet build 001_M3EXP/src/M3EXP.vbproj -nologo -v q
 cd "$out"
-export MONO_IOMAP=all
+export MONO_IOMAP=all LANG=it_IT.UTF-8
 if [ -n "${DISPLAY:-}" ]; then mono M3EXP.exe; else xvfb-run -a -s "-screen 0 1280x1024x24" mono M3EXP.exe; fi

@@ -9,7 +9,7 @@ Public Class StartTests
                    Dim main As Global.M3EXP.M3EXP = MyProject.Forms.M3EXP
                    main.Show()
                    Assert.True(main.Visible)
-                   main.SetupFrame.Visible = True
+                   Ui.ClickLink(main.LinkLabel2)
                    main.Button4.PerformClick()
                    Assert.True(MyProject.Forms.rapp.Visible)
                    Assert.EndsWith(" : " & main.serno.Text, MyProject.Forms.rapp.Label1.Text)

@@ -48,4 +48,24 @@ Public Module Ui
         Loop While Now < limit
         Return False
     End Function
+
+    ''' <summary>Clicks a link label as the user does.</summary>
+    Public Sub ClickLink(ByVal link As LinkLabel)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+    End Sub
+
+    ''' <summary>Runs body, closing each message box it shows; returns how many it closed.</summary>
+    Public Function ClosingMessageBoxes(ByVal body As Action) As Integer
+        Dim closed As Integer = 0
+        Using t As New System.Windows.Forms.Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                       If f.GetType().Name.Contains("MessageBox") Then f.Close() : closed += 1
+                                   Next
+                               End Sub
+            t.Start()
+            body()
+        End Using
+        Return closed
+    End Function
 End Module

@@ -144,7 +144,7 @@ Partial Public Class M3EXP
     ''' Runs once each time it is enabled, because it disables itself first. It then re-enables the
     ''' Read and Write buttons that WriteButton_Click turned off.
     ''' </summary>
-    Private Sub readtime_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub readtime_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles readtime.Tick
         DataMonitorForm.Aggiorna_stringa_install()
         DataMonitorForm.Aggiorna_stringa_id()
         DataMonitorForm.Aggiorna_stringa_hwv()
@@ -192,7 +192,7 @@ errore:
     ''' Per tick, turns the byte count gathered since the last tick into a rate. For example,
     ''' DataVX=24 shows 24*8*5 = 960 Bit/sec. DataVX is cleared after each tick.
     ''' </summary>
-    Private Sub CensVel_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CensVel_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CensVel.Tick
         ToolStripStatusLabel1.ToolTipText = CStr((DataVX * 8) * 5) & " Bit/sec"
         IntSpeed = CStr((DataVX * 8) * 5) & " Bit/sec"
         Dim failed, success, totalx As Integer
@@ -269,7 +269,7 @@ errore:
         If DataMonitorForm.ExpectLn3R Then g3s.Image = My.Resources.led_piccolo_verde Else g3s.Image = My.Resources.led_piccolo_grigio
         If DataMonitorForm.ExpectLn4R Then g4s.Image = My.Resources.led_piccolo_verde Else g4s.Image = My.Resources.led_piccolo_grigio
     End Sub
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ssound.CheckedChanged, CheckBox1.CheckedChanged, CheckBox2.CheckedChanged, CheckBox3.CheckedChanged, CheckBox4.CheckedChanged, CheckBox5.CheckedChanged, CheckBox6.CheckedChanged, CheckBox7.CheckedChanged, CheckBox8.CheckedChanged, CheckBox9.CheckedChanged, CheckBox10.CheckedChanged, CheckBox11.CheckedChanged, CheckBox12.CheckedChanged, CheckBox15.CheckedChanged, CheckBox16.CheckedChanged
         meckstyle(sender)
     End Sub
     ''' <summary>
@@ -334,11 +334,11 @@ errore:
     Private Sub ts_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SwapTemperatureCombo.SelectedIndexChanged
         Tswap = SwapTemperatureCombo.Text
     End Sub
-    Private Sub tac_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tac_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ColdTemperatureCombo.SelectedIndexChanged
         ' Same numeric rule as SwapTemperatureCombo.
         Tcold = ColdTemperatureCombo.Text
     End Sub
-    Private Sub SchemeLabel_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub SchemeLabel_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles scl1.LinkClicked, scl2.LinkClicked, scl3.LinkClicked, scl4.LinkClicked, scl5.LinkClicked, scl6.LinkClicked
         ' The link text is taken as a file name inside the Diagrams folder next to the executable.
         GoURL(My.Application.Info.DirectoryPath & "\Diagrams\" & sender.text)
     End Sub
@@ -349,17 +349,17 @@ errore:
         GoURL = ShellExecute(0, vbNullString, DestUrl, vbNullString, vbNullString, SW_SHOWNORMAL)
 
     End Function
-    Private Sub LinkLabel8_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel8_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles WebLink.LinkClicked
         GoURL(WebLink.Text)
     End Sub
-    Private Sub LinkLabel9_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel9_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles EmailLink.LinkClicked
         ' The mailto: prefix opens the mail client instead of a browser.
         GoURL("mailto:" & EmailLink.Text)
     End Sub
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         RestoreDefault()
     End Sub
-    Private Sub micrologobox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub micrologobox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles micrologobox.Click
         decwin.Show()
     End Sub
 
@@ -367,12 +367,12 @@ errore:
     ''' <summary>
     ''' Runs once, then hands off to dtREP's ReadWait timer, the same path as the Read button.
     ''' </summary>
-    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         Timer2.Enabled = False
         DataMonitorForm.ReadWait.Enabled = True
     End Sub
 
-    Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         PrintReport(sender, e)
     End Sub
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
@@ -381,16 +381,16 @@ errore:
     ''' <summary>
     ''' Runs once per enabling, then writes the connection log.
     ''' </summary>
-    Private Sub Timer3_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Timer3_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer3.Tick
         Timer3.Enabled = False
         ConnectionLog()
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         DataMonitorForm.OutputVoltageText.Text = "45"
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
 
         DataMonitorForm.OutputVoltageText.Text = "16"
     End Sub
@@ -398,7 +398,7 @@ errore:
     Private Sub LinkLabel5_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
     End Sub
 
-    Private Sub PictureBox17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox17.Click
         GoURL(My.Application.Info.DirectoryPath & "\Diagrams\")
 
     End Sub
@@ -439,7 +439,7 @@ errore:
         aggiornaschemi()
 
     End Sub
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         GoURL(pers.web_update)
     End Sub
 

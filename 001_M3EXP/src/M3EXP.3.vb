@@ -152,7 +152,7 @@ Partial Public Class M3EXP
         Catch
         End Try
     End Sub
-    Private Sub dcktimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub dcktimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dcktimer.Tick
         ' Self-test sweep: _ignitionTicks climbs by 10 up to 100, then falls back to 0, ten ticks
         ' each way.
         If DownFlag = False Then _ignitionTicks = _ignitionTicks + 10 Else _ignitionTicks = _ignitionTicks - 10
@@ -358,7 +358,7 @@ Partial Public Class M3EXP
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         DataMonitorForm.OutputVoltageText.Text = "16"
     End Sub
-    Private Sub CheckBox_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub CheckBox_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox9.CheckedChanged, CheckBox10.CheckedChanged, CheckBox11.CheckedChanged, CheckBox12.CheckedChanged, CheckBox15.CheckedChanged, CheckBox16.CheckedChanged
         GestisciStrumenti()
     End Sub
 

@@ -149,7 +149,7 @@ Module M3EXP_core
     End Function
 
     Public Function OttieniSensoriDisponibili()
-        Dim Ctfile As String = My.Application.Info.DirectoryPath & "\" & SPDir & "\"
+        Dim Ctfile As String = My.Application.Info.DirectoryPath & "\" & SPDir
 
         Dim Dir() As String = IO.Directory.GetFiles(Ctfile, "*.dec_ps")
         Dir = IO.Directory.GetFiles(Ctfile, "*.dec_ps")
@@ -161,9 +161,9 @@ Module M3EXP_core
         For Each d In Dir
             j = Len(d)
 
-            ' Ctfile already ends with a backslash, hence k + 1, and j − (k + 7) removes
+            ' k + 2 skips the folder path and its separator, and j − (k + 8) also removes
             ' ".dec_ps". There is no Try here, so a missing folder throws to the caller.
-            fileN(B) = Mid(d, k + 1, j - (k + 7))
+            fileN(B) = Mid(d, k + 2, j - (k + 8))
             B = B + 1
         Next
         OttieniSensoriDisponibili = fileN

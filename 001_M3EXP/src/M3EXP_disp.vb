@@ -64,7 +64,7 @@ Partial Public Class M3EXP
 1:
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' ReadButton is enabled only while connected, so it acts as the connection flag here.
         If ReadButton.Enabled Then
 
