@@ -1,10 +1,13 @@
 #!/usr/bin/env bash
-# Builds the program if needed and starts it under Mono, on $DISPLAY or under Xvfb when there is none.
+# Builds the program, makes the serial link to the ECU stand-in (stubs/link.sh) and starts the
+# program under Mono, on $DISPLAY or under Xvfb when there is none.
 set -euo pipefail
 cd "$(dirname "$0")"
 command -v mono >/dev/null || { apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq mono-complete xvfb xauth socat >/dev/null; }
 out=001_M3EXP/src/bin/Debug/net48
 dotnet build 001_M3EXP/src/M3EXP.vbproj -nologo -v q
+dotnet build stubs/ecu/Ecu.vbproj -nologo -v q
+source stubs/link.sh "$out"
 cd "$out"
 export MONO_IOMAP=all LANG=it_IT.UTF-8
 if [ -n "${DISPLAY:-}" ]; then mono M3EXP.exe; else xvfb-run -a -s "-screen 0 1280x1024x24" mono M3EXP.exe; fi

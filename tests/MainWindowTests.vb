@@ -6,7 +6,9 @@ Public Class MainWindowTests
 
     Private Shared ReadOnly Folder As String = MyProject.Application.Info.DirectoryPath
 
+    ''' <summary>A newly started main window.</summary>
     Private Shared Function Shown() As Global.M3EXP.M3EXP
+        MyProject.Forms.M3EXP = Nothing
         Dim main As Global.M3EXP.M3EXP = MyProject.Forms.M3EXP
         main.Show()
         Return main
