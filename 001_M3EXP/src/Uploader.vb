@@ -93,8 +93,7 @@ Public Class Uploader
     End Sub
 
     Private Sub upldt_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles upldt.Tick
-
-
+        idupload()
     End Sub
 
     Private Sub statstep_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles statstep.TextChanged

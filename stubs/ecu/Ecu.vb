@@ -22,8 +22,8 @@ Module Ecu
         Eeprom(1) = 104     ' switch temperature 30 °C, as SetTemp(30)
         Eeprom(2) = 146     ' cold temperature 10 °C, as SetTemp(10)
         Eeprom(16) = 33     ' user byte: sound, level sensor index 1, as usbyte
-        Eeprom(17) = 62     ' switch pressure up 0.8 bar, as GetADCValFromPress(0.8)
-        Eeprom(18) = 46     ' switch pressure down 0.6 bar, as GetADCValFromPress(0.6)
+        Eeprom(17) = 54     ' switch pressure up 0.7 bar, as GetADCValFromPress(0.7)
+        Eeprom(18) = 54     ' switch pressure down 0.7 bar, as GetADCValFromPress(0.7)
         Eeprom(19) = 116    ' minimum pressure 0.5 bar, as GetADCValFromPress(0.5 + 1)
         link = New FileStream(args(0), FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite, 1)
         Dim reader As New Thread(AddressOf ReadLoop) With {.IsBackground = True}
@@ -107,11 +107,11 @@ Module Ecu
         For i As Integer = 0 To 7
             Send(101 + 2 * i, Eeprom(248 + i))
         Next
-        For i As Integer = 0 To 2
-            Send(117 + i, Eeprom(241 + i))
-        Next
         For i As Integer = 0 To 15
             Send(140 + i, Eeprom(224 + i))
+        Next
+        For i As Integer = 0 To 2
+            Send(117 + i, Eeprom(241 + i))
         Next
     End Sub
 
