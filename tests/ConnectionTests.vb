@@ -29,6 +29,7 @@ Public Class ConnectionTests
                    Assert.Equal(3, MyProject.Forms.DataMonitorForm.CommPort.CommPort)
                    Assert.True(Ui.WaitFor(Function() Val(main.RpmLabel.Text) > 0 AndAlso main.contagiri.Needle.Value > 0 AndAlso main.Label7.Text.Contains(" mV ")))
                    Assert.True(Ui.WaitFor(Function() {main.Injector1Led, main.Injector2Led, main.Injector3Led, main.Injector4Led, main.Injector5Led}.Any(Function(led) IsGreen(led.Image))))
+                   Assert.True(Ui.WaitFor(Function() {main.g1s, main.g2s, main.g3s, main.g4s}.Any(Function(led) IsGreen(led.Image))))
                    Assert.True(Ui.WaitFor(Function() File.Exists(Global.M3EXP.Languages.SessionFile), 20))
                    main.connect.Checked = False
                    Assert.False(MyProject.Forms.DataMonitorForm.CommPort.PortOpen)
