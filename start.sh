@@ -11,12 +11,7 @@ command -v cupsd >/dev/null || need+=(cups printer-driver-cups-pdf)
 if [ ${#need[@]} -gt 0 ]; then
   apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq "${need[@]}" >/dev/null
 fi
-# Where no printer is installed, a PDF printer stands in for one (its files land in ~/PDF).
-lpstat -r >/dev/null 2>&1 || cupsd
-if ! lpstat -p 2>/dev/null | grep -q '^printer'; then
-  lpadmin -p PDF -E -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd 2>/dev/null
-  lpoptions -d PDF >/dev/null
-fi
+source stubs/printer.sh
 out=001_M3EXP/src/bin/Debug/net48
 dotnet build 001_M3EXP/src/M3EXP.vbproj -nologo -v q
 dotnet build stubs/ecu/Ecu.vbproj -nologo -v q

@@ -6,9 +6,11 @@ need=()
 command -v mono >/dev/null || need+=(mono-complete)
 command -v Xvfb >/dev/null || need+=(xvfb)
 command -v socat >/dev/null || need+=(socat)
+command -v cupsd >/dev/null || need+=(cups printer-driver-cups-pdf)
 if [ ${#need[@]} -gt 0 ]; then
   apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq "${need[@]}" >/dev/null
 fi
+source stubs/printer.sh
 dotnet build tests/Tests.vbproj -nologo -v q
 dotnet build stubs/ecu/Ecu.vbproj -nologo -v q
 out=tests/bin/Debug/net48

@@ -115,6 +115,34 @@ Public Class EcuJobsTests
     End Sub
 
     <Fact>
+    Public Sub ReportPrintsOnePageWithTheReportLines()
+        Ui.Run(Sub()
+                   Dim main = Setup()
+                   Read(main)
+                   MyProject.Forms.rapp = Nothing
+                   main.Button4.PerformClick()
+                   Dim preview As New Printing.PreviewPrintController
+                   main.PrintDocument1.PrintController = preview
+                   main.PrintDocument1.Print()
+                   Dim pages = preview.GetPreviewPageInfo()
+                   Assert.Single(pages)
+                   ' The report lines start under the logo, left of where the header starts.
+                   Dim page As New Bitmap(pages(0).Image)
+                   Dim scale As Double = page.Width / pages(0).PhysicalSize.Width
+                   Dim margins = main.PrintDocument1.DefaultPageSettings.Margins
+                   Dim logo As Image = main.pers.LogoProd.Image
+                   Dim ink As Boolean = False
+                   For x As Integer = CInt(margins.Left * scale) To CInt((margins.Left + 100 + logo.Width) * scale) - 1
+                       For y As Integer = CInt((margins.Top + logo.Height + 30) * scale) To page.Height - CInt(margins.Bottom * scale) - 1
+                           ink = ink OrElse page.GetPixel(x, y).GetBrightness() < 0.5
+                       Next
+                   Next
+                   Assert.True(ink)
+                   MyProject.Forms.rapp.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ReportSaveWritesBothFiles()
         Ui.Run(Sub()
                    Dim main = Setup()
