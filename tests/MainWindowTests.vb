@@ -107,6 +107,31 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub ADiagramLinkHandsItsFileToXdgOpen()
+        Ui.Run(Sub()
+                   Dim main = Shown()
+                   Dim bin As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+                   Dim record As String = Path.Combine(bin, "record")
+                   Dim searchPath As String = Environment.GetEnvironmentVariable("PATH")
+                   Directory.CreateDirectory(bin)
+                   File.WriteAllText(Path.Combine(bin, "xdg-open"), "#!/bin/sh" & vbLf & "printf '%s\n' ""$*"" >> '" & record & "'" & vbLf)
+                   Process.Start("chmod", "+x " & Path.Combine(bin, "xdg-open")).WaitForExit()
+                   Environment.SetEnvironmentVariable("PATH", bin & ":" & searchPath)
+                   Try
+                       Ui.ClickLink(main.LinkLabel3)
+                       Ui.ClickLink(main.scl1)
+                       Assert.True(Ui.WaitFor(Function() File.Exists(record) AndAlso File.ReadAllText(record).EndsWith(vbLf)))
+                       Dim opened As String = File.ReadAllText(record).TrimEnd()
+                       Assert.Equal(Path.Combine(Folder, "Diagrams", main.scl1.Text), opened)
+                       Assert.True(File.Exists(opened))
+                   Finally
+                       Environment.SetEnvironmentVariable("PATH", searchPath)
+                       Directory.Delete(bin, True)
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AnInstrumentCheckBoxHidesItsGauge()
         Ui.Run(Sub()
                    Dim main = Shown()

@@ -19,12 +19,19 @@ Public Module Utility
 
     ''' <summary>
     ''' Opens file (a path or a URL) with the desktop's default handler; there is no shell32 here.
+    ''' On Unix that handler is xdg-open, started directly with file as its one argument and its
+    ''' "\" turned into "/" (Mono 6 starts no handler through UseShellExecute, and maps "\" only
+    ''' for its own file calls); elsewhere the shell opens it.
     ''' Returns 42 when the handler was started and 0 when it was not, as the Windows call does
     ''' (a value above 32 is success).
     ''' </summary>
     Public Function ShellExecute(ByVal hwnd As Integer, ByVal verb As String, ByVal file As String, ByVal parameters As String, ByVal directory As String, ByVal show As Integer) As Integer
         Try
-            Process.Start(New ProcessStartInfo(file, parameters) With {.UseShellExecute = True, .WorkingDirectory = directory})
+            If Environment.OSVersion.Platform = PlatformID.Unix Then
+                Process.Start(New ProcessStartInfo("xdg-open", """" & file.Replace("\", "/") & """") With {.UseShellExecute = False, .WorkingDirectory = directory})
+            Else
+                Process.Start(New ProcessStartInfo(file, parameters) With {.UseShellExecute = True, .WorkingDirectory = directory})
+            End If
             Return 42
         Catch
             Return 0
