@@ -77,9 +77,21 @@ Public Class EcuJobsTests
         Ui.Run(Sub()
                    Dim main = Setup()
                    Ui.ClickLink(main.LinkLabel1)
-                   main.Button3.PerformClick()
-                   Assert.Equal("16", MyProject.Forms.DataMonitorForm.OutputVoltageText.Text)
-                   Assert.True(Ui.WaitFor(Function() MyProject.Forms.DataMonitorForm.OutputVoltageText.Text = ""))
+                   Dim commands As TextBox = MyProject.Forms.DataMonitorForm.OutputVoltageText
+                   Dim send = Sub(button As Button, command As String)
+                                  button.PerformClick()
+                                  Assert.Equal(command, commands.Text)
+                                  Assert.True(Ui.WaitFor(Function() commands.Text = ""))
+                              End Sub
+                   ' Each 16 switches the fuel; Reset (45) is enabled on petrol only. Start from gas.
+                   If main.Button1.Enabled Then send(main.Button3, "16")
+                   Assert.True(Ui.WaitFor(Function() Not main.Button1.Enabled, 5))
+                   send(main.Button3, "16")
+                   Assert.True(Ui.WaitFor(Function() main.Button1.Enabled, 5))
+                   Ui.ClickLink(main.LinkLabel2)
+                   send(main.Button1, "45")
+                   send(main.Button5, "16")
+                   Assert.True(Ui.WaitFor(Function() Not main.Button1.Enabled, 5))
                End Sub)
     End Sub
 

@@ -2,6 +2,7 @@
 ' serial protocol as the M3EXP program uses it, on the path of its end of the link (a pseudo-
 ' terminal made by socat). It keeps a 256-byte EEPROM, streams moving live readings, sends its
 ' stored parameters on 52, stores writes (12, address, 15, data) and echoes every byte it gets.
+' It runs on petrol during its 5-second warm-up and on gas after it; each 16 switches the fuel.
 Imports System.Collections.Concurrent
 Imports System.IO
 Imports System.Threading
@@ -13,6 +14,8 @@ Module Ecu
     Private link As FileStream
     Private writeState As Integer   ' 0 idle, 1 address expected, 2 separator 15 expected, 3 data expected
     Private writeAddress As Byte
+    Private gas As Boolean
+    Private warmedUp As Boolean
     Private ReadOnly Clock As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
 
     Sub Main(ByVal args() As String)
@@ -31,7 +34,8 @@ Module Ecu
         Do
             Dim cycle As Long = Clock.ElapsedMilliseconds
             Dim t As Double = cycle / 1000.0
-            Send(132, If(t > 5, 6, 2))
+            If Not warmedUp AndAlso t > 5 Then warmedUp = True : gas = True
+            Send(132, If(gas, 6, 2))
             Dim b As Byte
             Dim answered As New List(Of Byte)
             If Received.TryTake(b, 40) Then answered.Add(b)
@@ -70,7 +74,10 @@ Module Ecu
         link.Flush()
     End Sub
 
-    ''' <summary>A received byte: 52 asks for the parameters, 12 opens a write, then address, 15, data.</summary>
+    ''' <summary>
+    ''' A received byte: 52 asks for the parameters, 16 switches the fuel, 12 opens a write, then
+    ''' address, 15, data.
+    ''' </summary>
     Private Sub Take(ByVal b As Byte)
         Select Case writeState
             Case 3
@@ -83,7 +90,9 @@ Module Ecu
                 writeState = 2
             Case Else
                 Select Case b
-                    Case 0, 16, 45
+                    Case 0, 45
+                    Case 16
+                        gas = Not gas
                     Case 12
                         writeState = 1
                     Case 52
@@ -129,7 +138,7 @@ Module Ecu
         Send(178, CInt(150 + 6 * Math.Sin(t)))
         Send(190, CInt(50 + 25 * wave))
         Send(139, CInt(40 + 20 * wave))
-        Send(137, If(t > 5, 66, 4))
+        Send(137, If(gas, 66, 4))
         Send(164, CInt(128 + 8 * Math.Sin(t / 2)))
         Send(161, CInt(t) Mod 16 << 3)
         Send(123, 1 << (CInt(t) Mod 5))
