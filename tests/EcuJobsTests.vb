@@ -143,13 +143,10 @@ Public Class EcuJobsTests
                    Dim scale As Double = page.Width / pages(0).PhysicalSize.Width
                    Dim margins = main.PrintDocument1.DefaultPageSettings.Margins
                    Dim logo As Image = main.pers.LogoProd.Image
-                   Dim ink As Boolean = False
-                   For x As Integer = CInt(margins.Left * scale) To CInt((margins.Left + 100 + logo.Width) * scale) - 1
-                       For y As Integer = CInt((margins.Top + logo.Height + 30) * scale) To page.Height - CInt(margins.Bottom * scale) - 1
-                           ink = ink OrElse page.GetPixel(x, y).GetBrightness() < 0.5
-                       Next
-                   Next
-                   Assert.True(ink)
+                   Dim left As Integer = CInt(margins.Left * scale), top As Integer = CInt((margins.Top + logo.Height + 30) * scale)
+                   Dim columns = Enumerable.Range(left, CInt((margins.Left + 100 + logo.Width) * scale) - left)
+                   Dim rows = Enumerable.Range(top, page.Height - CInt(margins.Bottom * scale) - top)
+                   Assert.True(columns.Any(Function(x) rows.Any(Function(y) page.GetPixel(x, y).GetBrightness() < 0.5)))
                    MyProject.Forms.rapp.Close()
                End Sub)
     End Sub
