@@ -34,6 +34,16 @@ Public Class ConnectionTests
                    main.connect.Checked = False
                    Assert.False(MyProject.Forms.DataMonitorForm.CommPort.PortOpen)
                    Assert.Contains("Session closed", File.ReadAllText(Global.M3EXP.Languages.SessionFile))
+                   ' A listed port that cannot be opened is reported, and connect is unchecked.
+                   Dim link As String = Path.Combine(MyProject.Application.Info.DirectoryPath, "COM3")
+                   main.PortID.SelectedIndex = 1
+                   File.Move(link, link & ".away")
+                   Try
+                       Assert.Equal(1, Ui.ClosingMessageBoxes(Sub() main.connect.Checked = True))
+                       Assert.False(main.connect.Checked)
+                   Finally
+                       File.Move(link & ".away", link)
+                   End Try
                End Sub)
     End Sub
 
@@ -49,6 +59,7 @@ Public Class ConnectionTests
         Ui.Run(Sub()
                    Dim decoder As New Global.M3EXP.DataMonitorForm
                    Dim main As Global.M3EXP.M3EXP = MyProject.Forms.M3EXP
+                   decoder.MemoryMap.Text = ""
                    Feed(decoder, 170)
                    Dim failed As Integer = main.FailedPack
                    Feed(decoder, 165, 157, 54, 25, 170)

@@ -109,7 +109,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub ADiagramLinkHandsItsFileToXdgOpen()
         Ui.Run(Sub()
-                   Dim main = Shown()
+                   Dim extra = Enumerable.Range(1, 5).Select(Function(i) Path.Combine(Folder, "Diagrams", "Extra " & i & ".txt")).ToArray()
                    Dim bin As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
                    Dim record As String = Path.Combine(bin, "record")
                    Dim searchPath As String = Environment.GetEnvironmentVariable("PATH")
@@ -118,6 +118,12 @@ Public Class MainWindowTests
                    Process.Start("chmod", "+x " & Path.Combine(bin, "xdg-open")).WaitForExit()
                    Environment.SetEnvironmentVariable("PATH", bin & ":" & searchPath)
                    Try
+                       ' Seven files: the first six fill the six links.
+                       For Each f As String In extra
+                           File.WriteAllText(f, "")
+                       Next
+                       Dim main = Shown()
+                       Assert.DoesNotContain("", {main.scl1.Text, main.scl2.Text, main.scl3.Text, main.scl4.Text, main.scl5.Text, main.scl6.Text})
                        Ui.ClickLink(main.LinkLabel3)
                        Ui.ClickLink(main.scl1)
                        Assert.True(Ui.WaitFor(Function() File.Exists(record) AndAlso File.ReadAllText(record).EndsWith(vbLf)))
@@ -127,6 +133,9 @@ Public Class MainWindowTests
                    Finally
                        Environment.SetEnvironmentVariable("PATH", searchPath)
                        Directory.Delete(bin, True)
+                       For Each f As String In extra
+                           File.Delete(f)
+                       Next
                    End Try
                End Sub)
     End Sub

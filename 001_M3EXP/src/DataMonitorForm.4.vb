@@ -52,7 +52,7 @@ Partial Class DataMonitorForm
     End Sub
 
     Private Sub map_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MemoryMap.TextChanged
-        If CDbl(MemoryMap.Text) > 0 Then
+        If Val(MemoryMap.Text) > 0 Then
             Exit Sub
         End If
     End Sub
@@ -148,6 +148,7 @@ Partial Class DataMonitorForm
                 CommPort.PortOpen = False : M3EXP.connect.Checked = False
             End Try
         Next
+        PCports.Close()
 
     End Sub
 

@@ -121,7 +121,7 @@ Partial Public Class M3EXP
                 .Visible = False
             End With
             For j = 0 To Chart2.NSeries - 1
-                For i = 0 To Chart2.NValues
+                For i = 0 To Chart2.NValues - 1
                     Chart2.Value(j, i) = 0
                 Next
                 Chart2.Refresh()
@@ -131,7 +131,7 @@ Partial Public Class M3EXP
         ' When CheckBox12 is off, series 0 and 1 of Chart1 are zeroed.
         If CheckBox12.Checked = True Then
         Else
-            For i = 0 To Chart1.NValues
+            For i = 0 To Chart1.NValues - 1
                 Chart1.Value(0, i) = 0
                 Chart1.Value(1, i) = 0
             Next
@@ -257,7 +257,7 @@ errore:
         aggiorna_pilot(0, 0)
         ToolStripStatusLabel4.Text = Format(Now, "dd/MM/yyyy")
         ' hh is the 12-hour hour.
-        ToolStripStatusLabel5.Text = Format(Now, "hh:mm.ss")
+        ToolStripStatusLabel5.Text = Format(Now, "HH:mm.ss")
     End Sub
     ''' <summary>
     ''' Sets the line-ready LEDs g1s to g4s from the flags that address 161 decodes, as CensVel_Tick
@@ -314,7 +314,7 @@ errore:
             Chart2.Gallery = SoftwareFX.ChartFX.Gallery.Lines
             Chart2.NValues = 100
             Chart2.NSeries = 8
-            For k = 0 To Chart2.NValues
+            For k = 0 To Chart2.NValues - 1
                 Chart2.Value(0, k) = 0
                 Chart2.Value(1, k) = 0
                 Chart2.Value(2, k) = 0
@@ -428,8 +428,8 @@ errore:
             i = 0
             While enu.MoveNext
                 endX = Len(CType(enu.Current, String))
-                filename = Mid(CType(enu.Current, String), startX + 2, (endX - (startX + 0)))
-                IO.File.Copy(enu.Current, My.Application.Info.DirectoryPath & "\Diagrams\")
+                filename = Mid(CType(enu.Current, String), startX + 1, (endX - (startX + 0)))
+                IO.File.Copy(enu.Current, My.Application.Info.DirectoryPath & "\Diagrams\" & filename)
                 i += 1
             End While
             MsgBox(Languages.GetWord("updatediagramsuccess"), MsgBoxStyle.Critical, pers.nome_produttore & " - " & pers.nome_applicazione)

@@ -149,6 +149,7 @@ Partial Public Class M3EXP
                 ' Single-digit ports get two extra spaces so the device names line up.
                 If j > 9 Then PortID.Items.Add("COM" & j & "   (" & Dev & ")") Else PortID.Items.Add("COM" & j & "     (" & Dev & ")")
             Next
+            key.Close()
         Catch
         End Try
     End Sub
@@ -299,12 +300,12 @@ Partial Public Class M3EXP
             Panel7.Visible = False
             Panel8.Visible = False
             ' Clears old samples before a new session so stale data is not scrolled in.
-            For k = 0 To Chart1.NValues
+            For k = 0 To Chart1.NValues - 1
                 Chart1.Value(0, k) = 0
                 Chart1.Value(1, k) = 0
             Next
 
-            For k = 0 To Chart2.NValues
+            For k = 0 To Chart2.NValues - 1
                 Chart2.Value(0, k) = 0
                 Chart2.Value(1, k) = 0
                 Chart2.Value(2, k) = 0

@@ -61,12 +61,13 @@ Module M3EXP_core
             Dir = IO.Directory.GetFiles(Ctfile, "*.*")
             Dim i, j, k, B, m As Integer, d As String
             ' There are only six slots, one for each label in aggiornaschemi. Fewer files leave
-            ' Nothing entries. A seventh file overflows the array, and the Catch then returns
-            ' Nothing.
+            ' Nothing entries, and files past the sixth are left out. A missing folder makes the
+            ' Catch return Nothing.
             Dim fileN(5) As String
             B = 0
             k = Len(Ctfile)
             For Each d In Dir
+                If B > 5 Then Exit For
                 j = Len(d)
 
                 ' Unlike the other lists, these names keep their extension.
@@ -281,11 +282,12 @@ Module M3EXP_core
 
 
     ''' <summary>
-    ''' Fills exactly six labels. A Nothing entry leaves its label empty.
+    ''' Fills exactly six labels. A Nothing entry, or no list at all, leaves its label empty.
     ''' </summary>
     Public Sub aggiornaschemi()
         Dim k(5) As String
         k = OttieniSchemiDisponibili()
+        If k Is Nothing Then ReDim k(5)
 
         M3EXP.scl1.Text = k(0)
         M3EXP.scl2.Text = k(1)
@@ -369,6 +371,7 @@ Module M3EXP_core
                     a = Nothing
                 End Try
             Else
+                a.Close()
                 MsgBox("Sorry not valid init file", MsgBoxStyle.Critical)
             End If
         Catch
@@ -428,6 +431,7 @@ Module M3EXP_core
                     a = Nothing
                 End Try
             Else
+                a.Close()
                 MsgBox("Sorry not valid def file", MsgBoxStyle.Critical)
             End If
         Catch
@@ -797,7 +801,7 @@ Module M3EXP_core
         stringF = New StringFormat(StringFormatFlags.LineLimit)
         Dim text As String = M3EXP.pers.nome_produttore & " - " & M3EXP.pers.nome_applicazione & " - " & M3EXP.pers.versione
         text += vbCrLf & "Report ECU"
-        text += vbCrLf & Format(Now, "dd/MM/yyyy hh:mm.ss")
+        text += vbCrLf & Format(Now, "dd/MM/yyyy HH:mm.ss")
 
 
         e.Graphics.DrawImage(M3EXP.pers.LogoProd.Image, Offset, l)
@@ -849,6 +853,10 @@ Module M3EXP_core
         e.Graphics.MeasureString(Mid(text, bodyPos + 1), printFont3, New SizeF(PaperWidth, PaperHeight), stringF, k, linesPrinted)
         e.Graphics.DrawString(Mid(text, bodyPos + 1), printFont3, System.Drawing.Brushes.Black, RectFi, stringF)
         bodyPos += k
+        printFont.Dispose()
+        printFont2.Dispose()
+        printFont3.Dispose()
+        stringF.Dispose()
     End Sub
     ''' <summary>
     ''' Writes the same report twice: under the program folder, and in a folder named after the

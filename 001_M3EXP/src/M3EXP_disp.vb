@@ -7,7 +7,7 @@ Partial Public Class M3EXP
 #Region " Variables "
 #End Region
     Private Sub CheckBox6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles connect.CheckedChanged
-        ' Any error jumps to the end, leaving later steps such as starting the timers undone.
+        ' Any error jumps to the end, which shows it and unchecks connect again.
         On Error GoTo 1
         Dim CONTEGGIO As Integer
         Dim regMan As RegistryKey
@@ -22,11 +22,11 @@ Partial Public Class M3EXP
                 DataMonitorForm.searchcom(1)
                 PortID.SelectedIndex = 0
             Else
-                For CONTEGGIO = 0 To Registry.LocalMachine.OpenSubKey("HARDWARE\DEVICEMAP\SERIALCOMM", False).ValueCount - 1 'legge numero porte disponibili in sistema
+                For CONTEGGIO = 0 To regMan.ValueCount - 1 'legge numero porte disponibili in sistema
                     ' portN keeps the registry's value order so that it matches the port list.
                     ' Entry 0 of PortID is the AUTO choice, hence SelectedIndex - 1 below.
-                    PortType = Mid(Registry.LocalMachine.OpenSubKey("HARDWARE\DEVICEMAP\SERIALCOMM").GetValueNames()(CONTEGGIO), 9)
-                    PortName = Registry.LocalMachine.OpenSubKey("HARDWARE\DEVICEMAP\SERIALCOMM").GetValue(Registry.LocalMachine.OpenSubKey("HARDWARE\DEVICEMAP\SERIALCOMM").GetValueNames()(CONTEGGIO))
+                    PortType = Mid(regMan.GetValueNames()(CONTEGGIO), 9)
+                    PortName = regMan.GetValue(regMan.GetValueNames()(CONTEGGIO))
                     ' The digits after "COM" give the port number, so "COM12" gives 12 and "COM3"
                     ' gives 3.
                     PortNumber = Val(Mid(PortName, 4, 2))
@@ -59,9 +59,12 @@ Partial Public Class M3EXP
             ReadButton.Enabled = False
             WriteButton.Enabled = False
             M3EXP_core.DisConnectionLog()
+            If regMan IsNot Nothing Then regMan.Close()
             Exit Sub
         End If
 1:
+        If regMan IsNot Nothing Then regMan.Close()
+        If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Critical, pers.nome_produttore & " - " & pers.nome_applicazione) : connect.Checked = False
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
@@ -218,7 +221,7 @@ Partial Public Class M3EXP
                     For idx = goa To goa + sezpet 'accendi pet
                         pos(0, idx) = pet
                     Next
-                    pos(1, goa + sezpet) = gas + 1 'corregge posizione pet in modo che si abbia zero Gradi
+                    pos(0, goa + sezpet) = gas + 1 'corregge posizione pet in modo che si abbia zero Gradi
                     For idx = goa + sezpet + 1 To goa + sezpet + 1 + sezjet 'spegni pet
                         pos(0, idx) = gas
                     Next

@@ -34,11 +34,11 @@ Public Class Uploader
 
         Datainst = TextBox3.Text
 
-        ' The text of statstep selects the step; step 0 is also started directly because the text
-        ' may already be "0".
+        ' The text of statstep selects the step; step 0's branch is also run directly because the
+        ' text may already be "0".
         statstep.Text = "0"
 
-        idecuupcontr()
+        statstep_TextChanged(statstep, EventArgs.Empty)
 
     End Sub
 
