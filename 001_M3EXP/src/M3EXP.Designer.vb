@@ -199,6 +199,7 @@ Partial Class M3EXP
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents dcktimer As System.Windows.Forms.Timer
     Friend WithEvents AboutFrame As System.Windows.Forms.GroupBox
+    Public WithEvents SetupFrame As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox20 As System.Windows.Forms.GroupBox
     Friend WithEvents Label12 As System.Windows.Forms.Label
     Friend WithEvents micrologobox As System.Windows.Forms.PictureBox
@@ -1220,8 +1221,8 @@ Partial Class M3EXP
         Me.RadioButton1.BackColor = System.Drawing.Color.Gainsboro
         Me.RadioButton1.ForeColor = System.Drawing.Color.Black
         Me.RadioButton1.Location = New System.Drawing.Point(438, 160)
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
+        Me.InitializeComponentCharts()
+        Me.InitializeComponentSetup()
+        Me.InitializeComponentAbout()
     End Sub
 End Class

@@ -5,7 +5,7 @@ Partial Class M3EXP
     'Può essere modificata mediante Progettazione Windows Form.  
     'Non modificarla mediante l'editor del codice.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeComponentAbout()
         Dim Needle4 As KineticaRT.Controls.DialNeedle = New KineticaRT.Controls.DialNeedle
         Dim Needle5 As KineticaRT.Controls.DialNeedle = New KineticaRT.Controls.DialNeedle
         Me.GroupBox2.Name = "GroupBox2"

@@ -5,7 +5,7 @@ Partial Class M3EXP
     'Può essere modificata in Progettazione Windows Form.  
     'Non modificarla mediante l'editor del codice.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeComponentCharts()
         Me.RadioButton1.Margin = New System.Windows.Forms.Padding(2, 3, 3, 1)
         Me.RadioButton1.Name = "RadioButton1"
         Me.RadioButton1.Size = New System.Drawing.Size(14, 13)
