@@ -59,7 +59,7 @@ Public Class ConnectionTests
         Ui.Run(Sub()
                    Dim decoder As New Global.M3EXP.DataMonitorForm
                    Dim main As Global.M3EXP.M3EXP = MyProject.Forms.M3EXP
-                   decoder.MemoryMap.Text = ""
+                   decoder.MapPressureText.Text = ""
                    Feed(decoder, 170)
                    Dim failed As Integer = main.FailedPack
                    Feed(decoder, 165, 157, 54, 25, 170)
@@ -93,7 +93,7 @@ Public Class ConnectionTests
                    Feed(decoder, 170, 165, 139, 53, 45, 170, 165, 137, 53, 66, 170, 165, 164, 53, 138, 170)
                    Assert.True(decoder.ExpectGpls)
                    Assert.Equal(1.0, CDbl(decoder.GasTrim), 6)
-                   Assert.Equal(5.5, CDbl(decoder.GasInjectionTemp), 6)
+                   Assert.Equal(5.5, CDbl(decoder.GasInjectionTime), 6)
                    Feed(decoder, 165, 137, 53, 53, 170)
                    Assert.True(decoder.ExpectGpls)
                    Feed(decoder, 165, 137, 53, 4, 170, 165, 164, 53, 138, 170)

@@ -77,7 +77,7 @@ Public Class EcuJobsTests
         Ui.Run(Sub()
                    Dim main = Setup()
                    Ui.ClickLink(main.LinkLabel1)
-                   Dim commands As TextBox = MyProject.Forms.DataMonitorForm.OutputVoltageText
+                   Dim commands As TextBox = MyProject.Forms.DataMonitorForm.OutputValueText
                    Dim send = Sub(button As Button, command As String)
                                   button.PerformClick()
                                   Assert.Equal(command, commands.Text)

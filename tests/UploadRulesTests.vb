@@ -20,7 +20,7 @@ Public Class UploadRulesTests
                        Monitor.ReadWait.Enabled = False
                        Monitor.EepromUpdateFlag.Checked = False
                        Monitor.eeupframe.Checked = False
-                       Monitor.OutputVoltageText.Text = ""
+                       Monitor.OutputValueText.Text = ""
                        Monitor.eeupstep.Text = "0"
                    End Try
                End Sub)
@@ -31,21 +31,21 @@ Public Class UploadRulesTests
         Isolated(Sub()
                      MyProject.Forms.M3EXP.UPLOADTYPEID = False
                      Monitor.eeupframe.Checked = False
-                     Monitor.EraseAddressText.Text = "5"
-                     Monitor.EditText.Text = "77"
+                     Monitor.EepromAddressText.Text = "5"
+                     Monitor.EepromDataText.Text = "77"
                      Monitor.eeupstep.Text = "0"
-                     Monitor.OutputVoltageText.Text = ""
+                     Monitor.OutputValueText.Text = ""
                      Core.eeup_protocol()
-                     Assert.Equal("12", Monitor.OutputVoltageText.Text)
+                     Assert.Equal("12", Monitor.OutputValueText.Text)
                      Core.eeup_protocol()
-                     Monitor.OutputVoltageText.Text = ""
+                     Monitor.OutputValueText.Text = ""
                      Core.eeup_protocol()
-                     Assert.Equal("12", Monitor.OutputVoltageText.Text)
+                     Assert.Equal("12", Monitor.OutputValueText.Text)
                      Dim sent As New List(Of String)
                      For i As Integer = 1 To 3
-                         Monitor.OutputVoltageText.Text = ""
+                         Monitor.OutputValueText.Text = ""
                          Core.eeup_protocol()
-                         sent.Add(Monitor.OutputVoltageText.Text)
+                         sent.Add(Monitor.OutputValueText.Text)
                      Next
                      Assert.Equal({"5", "15", "77"}, sent)
                      Assert.False(Monitor.EepromUpdateFlag.Checked)
@@ -65,13 +65,13 @@ Public Class UploadRulesTests
                      For i As Integer = 1 To 6
                          Monitor.EepromUpdateFlag.Checked = False
                          Core.all_upload()
-                         addresses.Add(Monitor.EraseAddressText.Text)
-                         If i = 1 Then Assert.Equal("104", Monitor.EditText.Text)
+                         addresses.Add(Monitor.EepromAddressText.Text)
+                         If i = 1 Then Assert.Equal("104", Monitor.EepromDataText.Text)
                          Core.all_upload()
-                         Assert.Equal(addresses.Last(), Monitor.EraseAddressText.Text)
+                         Assert.Equal(addresses.Last(), Monitor.EepromAddressText.Text)
                      Next
                      Assert.Equal({"1", "2", "16", "17", "18", "19"}, addresses)
-                     Assert.Equal("116", Monitor.EditText.Text)
+                     Assert.Equal("116", Monitor.EepromDataText.Text)
                      Assert.Equal("1", Monitor.EepromUpDataCount.Text)
                      Assert.False(Monitor.eeupframe.Checked)
                      Assert.True(main.WriteButton.Enabled)
@@ -88,17 +88,17 @@ Public Class UploadRulesTests
                      up.statstep.Text = "0"
                      up.SerialCheckBox.Checked = True
                      Core.id(1)
-                     Assert.Equal({"248", "65"}, {Monitor.EraseAddressText.Text, Monitor.EditText.Text})
+                     Assert.Equal({"248", "65"}, {Monitor.EepromAddressText.Text, Monitor.EepromDataText.Text})
                      Core.id(9)
                      Assert.Equal("1", up.statstep.Text)
-                     Assert.Equal("0", Monitor.EraseAddressText.Text)
+                     Assert.Equal("0", Monitor.EepromAddressText.Text)
                      Core.instid(16)
-                     Assert.Equal("239", Monitor.EraseAddressText.Text)
+                     Assert.Equal("239", Monitor.EepromAddressText.Text)
                      Core.instid(17)
                      Assert.Equal("2", up.statstep.Text)
                      up.InstDateCheckBox.Checked = True
                      Core.data(3)
-                     Assert.Equal({"243", "14"}, {Monitor.EraseAddressText.Text, Monitor.EditText.Text})
+                     Assert.Equal({"243", "14"}, {Monitor.EepromAddressText.Text, Monitor.EepromDataText.Text})
                      Core.data(4)
                      Assert.Equal("3", up.statstep.Text)
                      up.statstep.Text = "0"

@@ -14,11 +14,11 @@ Partial Friend Class DataMonitorForm
     Public WithEvents DataReportText As System.Windows.Forms.TextBox
     Public WithEvents DataReportEnabled As System.Windows.Forms.CheckBox
     Public WithEvents ReportGroupBox As System.Windows.Forms.GroupBox
-    Public WithEvents MemoryMap As System.Windows.Forms.TextBox
+    Public WithEvents MapPressureText As System.Windows.Forms.TextBox
     Public WithEvents RpmDataText As System.Windows.Forms.TextBox
     Public WithEvents prail As System.Windows.Forms.TextBox
-    Public WithEvents TransitionId As System.Windows.Forms.TextBox
-    Public WithEvents TargetPlaneText As System.Windows.Forms.TextBox
+    Public WithEvents WaterTemperatureText As System.Windows.Forms.TextBox
+    Public WithEvents GasTemperatureText As System.Windows.Forms.TextBox
     Public WithEvents Command5 As System.Windows.Forms.Button
     Public WithEvents FirmwareUpdateTimer As System.Windows.Forms.Timer
     Public WithEvents EraseOffEnabled As System.Windows.Forms.CheckBox
@@ -36,10 +36,10 @@ Partial Friend Class DataMonitorForm
     Public WithEvents Line4Ready As System.Windows.Forms.CheckBox
     Public WithEvents Line3Ready As System.Windows.Forms.CheckBox
     Public WithEvents Line2Ready As System.Windows.Forms.CheckBox
-    Public WithEvents OutputVoltageText As System.Windows.Forms.TextBox
+    Public WithEvents OutputValueText As System.Windows.Forms.TextBox
     Public WithEvents TransmitRetryTimer As System.Windows.Forms.Timer
-    Public WithEvents EraseAddressText As System.Windows.Forms.TextBox
-    Public WithEvents EditText As System.Windows.Forms.TextBox
+    Public WithEvents EepromAddressText As System.Windows.Forms.TextBox
+    Public WithEvents EepromDataText As System.Windows.Forms.TextBox
     Public WithEvents EepromUpdateFlag As System.Windows.Forms.CheckBox
     Public WithEvents XText As System.Windows.Forms.TextBox
     Public WithEvents NctEnabled As System.Windows.Forms.CheckBox

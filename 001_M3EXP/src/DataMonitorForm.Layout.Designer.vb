@@ -30,10 +30,10 @@ Partial Class DataMonitorForm
 		Me._Check1_0 = New System.Windows.Forms.CheckBox
 		Me.Label37 = New System.Windows.Forms.Label
 		Me.Label36 = New System.Windows.Forms.Label
-		Me.TemplateText = New System.Windows.Forms.TextBox
-		Me.ItTextBox = New System.Windows.Forms.TextBox
-		Me.TimeLimit2Text = New System.Windows.Forms.TextBox
-		Me.TimeLimit1Text = New System.Windows.Forms.TextBox
+		Me.GasInjectionTimeText = New System.Windows.Forms.TextBox
+		Me.PetrolInjectionTimeText = New System.Windows.Forms.TextBox
+		Me.Lambda2Text = New System.Windows.Forms.TextBox
+		Me.Lambda1Text = New System.Windows.Forms.TextBox
 		Me.Frame2 = New System.Windows.Forms.GroupBox
 		Me.AddressText = New System.Windows.Forms.TextBox
 		Me.datatx = New System.Windows.Forms.TextBox
@@ -58,11 +58,11 @@ Partial Class DataMonitorForm
 		Me.repen = New System.Windows.Forms.CheckBox
 		Me.DataReportText = New System.Windows.Forms.TextBox
 		Me.DataReportEnabled = New System.Windows.Forms.CheckBox
-		Me.MemoryMap = New System.Windows.Forms.TextBox
+		Me.MapPressureText = New System.Windows.Forms.TextBox
 		Me.RpmDataText = New System.Windows.Forms.TextBox
 		Me.prail = New System.Windows.Forms.TextBox
-		Me.TransitionId = New System.Windows.Forms.TextBox
-		Me.TargetPlaneText = New System.Windows.Forms.TextBox
+		Me.WaterTemperatureText = New System.Windows.Forms.TextBox
+		Me.GasTemperatureText = New System.Windows.Forms.TextBox
 		Me.Command5 = New System.Windows.Forms.Button
 		Me.DataMemoryGroupBox = New System.Windows.Forms.GroupBox
 		Me.EraseOffEnabled = New System.Windows.Forms.CheckBox
@@ -80,9 +80,9 @@ Partial Class DataMonitorForm
 		Me.Line4Ready = New System.Windows.Forms.CheckBox
 		Me.Line3Ready = New System.Windows.Forms.CheckBox
 		Me.Line2Ready = New System.Windows.Forms.CheckBox
-		Me.OutputVoltageText = New System.Windows.Forms.TextBox
-		Me.EraseAddressText = New System.Windows.Forms.TextBox
-		Me.EditText = New System.Windows.Forms.TextBox
+		Me.OutputValueText = New System.Windows.Forms.TextBox
+		Me.EepromAddressText = New System.Windows.Forms.TextBox
+		Me.EepromDataText = New System.Windows.Forms.TextBox
 		Me.EepromUpdateFlag = New System.Windows.Forms.CheckBox
 		Me.XText = New System.Windows.Forms.TextBox
 		Me.NctEnabled = New System.Windows.Forms.CheckBox
@@ -136,10 +136,10 @@ Partial Class DataMonitorForm
 		Me.Datrep.Controls.Add(Me.Frame4)
 		Me.Datrep.Controls.Add(Me.Frame3)
 		Me.Datrep.Controls.Add(Me.GroupBn)
-		Me.Datrep.Controls.Add(Me.TemplateText)
-		Me.Datrep.Controls.Add(Me.ItTextBox)
-		Me.Datrep.Controls.Add(Me.TimeLimit2Text)
-		Me.Datrep.Controls.Add(Me.TimeLimit1Text)
+		Me.Datrep.Controls.Add(Me.GasInjectionTimeText)
+		Me.Datrep.Controls.Add(Me.PetrolInjectionTimeText)
+		Me.Datrep.Controls.Add(Me.Lambda2Text)
+		Me.Datrep.Controls.Add(Me.Lambda1Text)
 		Me.Datrep.Controls.Add(Me.Frame2)
 		Me.Datrep.Controls.Add(Me.Frame1)
 		Me.Datrep.Controls.Add(Me.CommPort)
@@ -151,11 +151,11 @@ Partial Class DataMonitorForm
 		Me.Datrep.Controls.Add(Me.Level1Time)
 		Me.Datrep.Controls.Add(Me.NbobText)
 		Me.Datrep.Controls.Add(Me.ReportGroupBox)
-		Me.Datrep.Controls.Add(Me.MemoryMap)
+		Me.Datrep.Controls.Add(Me.MapPressureText)
 		Me.Datrep.Controls.Add(Me.RpmDataText)
 		Me.Datrep.Controls.Add(Me.prail)
-		Me.Datrep.Controls.Add(Me.TransitionId)
-		Me.Datrep.Controls.Add(Me.TargetPlaneText)
+		Me.Datrep.Controls.Add(Me.WaterTemperatureText)
+		Me.Datrep.Controls.Add(Me.GasTemperatureText)
 		Me.Datrep.Controls.Add(Me.Command5)
 		Me.Datrep.Controls.Add(Me.DataMemoryGroupBox)
 		Me.Datrep.Controls.Add(Me.Label3)
@@ -536,73 +536,73 @@ Partial Class DataMonitorForm
 		Me.Label36.TabIndex = 38
 		Me.Label36.Text = "LSB"
 		'
-		'TemplateText
+		'GasInjectionTimeText
 		'
-		Me.TemplateText.AcceptsReturn = True
-		Me.TemplateText.BackColor = System.Drawing.SystemColors.Control
-		Me.TemplateText.BorderStyle = System.Windows.Forms.BorderStyle.None
-		Me.TemplateText.Cursor = System.Windows.Forms.Cursors.IBeam
-		Me.TemplateText.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.TemplateText.ForeColor = System.Drawing.SystemColors.WindowText
-		Me.TemplateText.Location = New System.Drawing.Point(112, 192)
-		Me.TemplateText.MaxLength = 0
-		Me.TemplateText.Name = "tplt"
-		Me.TemplateText.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.TemplateText.Size = New System.Drawing.Size(25, 13)
-		Me.TemplateText.TabIndex = 87
-		Me.TemplateText.Text = "0"
-		Me.TemplateText.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+		Me.GasInjectionTimeText.AcceptsReturn = True
+		Me.GasInjectionTimeText.BackColor = System.Drawing.SystemColors.Control
+		Me.GasInjectionTimeText.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me.GasInjectionTimeText.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me.GasInjectionTimeText.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.GasInjectionTimeText.ForeColor = System.Drawing.SystemColors.WindowText
+		Me.GasInjectionTimeText.Location = New System.Drawing.Point(112, 192)
+		Me.GasInjectionTimeText.MaxLength = 0
+		Me.GasInjectionTimeText.Name = "tplt"
+		Me.GasInjectionTimeText.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.GasInjectionTimeText.Size = New System.Drawing.Size(25, 13)
+		Me.GasInjectionTimeText.TabIndex = 87
+		Me.GasInjectionTimeText.Text = "0"
+		Me.GasInjectionTimeText.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
 		'
-		'ItTextBox
+		'PetrolInjectionTimeText
 		'
-		Me.ItTextBox.AcceptsReturn = True
-		Me.ItTextBox.BackColor = System.Drawing.SystemColors.Control
-		Me.ItTextBox.BorderStyle = System.Windows.Forms.BorderStyle.None
-		Me.ItTextBox.Cursor = System.Windows.Forms.Cursors.IBeam
-		Me.ItTextBox.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.ItTextBox.ForeColor = System.Drawing.SystemColors.WindowText
-		Me.ItTextBox.Location = New System.Drawing.Point(104, 176)
-		Me.ItTextBox.MaxLength = 0
-		Me.ItTextBox.Name = "Itt"
-		Me.ItTextBox.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.ItTextBox.Size = New System.Drawing.Size(41, 13)
-		Me.ItTextBox.TabIndex = 86
-		Me.ItTextBox.Text = "0"
-		Me.ItTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+		Me.PetrolInjectionTimeText.AcceptsReturn = True
+		Me.PetrolInjectionTimeText.BackColor = System.Drawing.SystemColors.Control
+		Me.PetrolInjectionTimeText.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me.PetrolInjectionTimeText.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me.PetrolInjectionTimeText.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.PetrolInjectionTimeText.ForeColor = System.Drawing.SystemColors.WindowText
+		Me.PetrolInjectionTimeText.Location = New System.Drawing.Point(104, 176)
+		Me.PetrolInjectionTimeText.MaxLength = 0
+		Me.PetrolInjectionTimeText.Name = "Itt"
+		Me.PetrolInjectionTimeText.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.PetrolInjectionTimeText.Size = New System.Drawing.Size(41, 13)
+		Me.PetrolInjectionTimeText.TabIndex = 86
+		Me.PetrolInjectionTimeText.Text = "0"
+		Me.PetrolInjectionTimeText.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
 		'
-		'TimeLimit2Text
+		'Lambda2Text
 		'
-		Me.TimeLimit2Text.AcceptsReturn = True
-		Me.TimeLimit2Text.BackColor = System.Drawing.SystemColors.Control
-		Me.TimeLimit2Text.BorderStyle = System.Windows.Forms.BorderStyle.None
-		Me.TimeLimit2Text.Cursor = System.Windows.Forms.Cursors.IBeam
-		Me.TimeLimit2Text.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.TimeLimit2Text.ForeColor = System.Drawing.SystemColors.WindowText
-		Me.TimeLimit2Text.Location = New System.Drawing.Point(104, 104)
-		Me.TimeLimit2Text.MaxLength = 3
-		Me.TimeLimit2Text.Name = "tl2"
-		Me.TimeLimit2Text.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.TimeLimit2Text.Size = New System.Drawing.Size(41, 13)
-		Me.TimeLimit2Text.TabIndex = 4
-		Me.TimeLimit2Text.Text = "0"
-		Me.TimeLimit2Text.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+		Me.Lambda2Text.AcceptsReturn = True
+		Me.Lambda2Text.BackColor = System.Drawing.SystemColors.Control
+		Me.Lambda2Text.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me.Lambda2Text.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me.Lambda2Text.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Lambda2Text.ForeColor = System.Drawing.SystemColors.WindowText
+		Me.Lambda2Text.Location = New System.Drawing.Point(104, 104)
+		Me.Lambda2Text.MaxLength = 3
+		Me.Lambda2Text.Name = "tl2"
+		Me.Lambda2Text.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.Lambda2Text.Size = New System.Drawing.Size(41, 13)
+		Me.Lambda2Text.TabIndex = 4
+		Me.Lambda2Text.Text = "0"
+		Me.Lambda2Text.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
 		'
-		'TimeLimit1Text
+		'Lambda1Text
 		'
-		Me.TimeLimit1Text.AcceptsReturn = True
-		Me.TimeLimit1Text.BackColor = System.Drawing.SystemColors.Control
-		Me.TimeLimit1Text.BorderStyle = System.Windows.Forms.BorderStyle.None
-		Me.TimeLimit1Text.Cursor = System.Windows.Forms.Cursors.IBeam
-		Me.TimeLimit1Text.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.TimeLimit1Text.ForeColor = System.Drawing.SystemColors.WindowText
-		Me.TimeLimit1Text.Location = New System.Drawing.Point(96, 88)
-		Me.TimeLimit1Text.MaxLength = 3
-		Me.TimeLimit1Text.Name = "tl1"
-		Me.TimeLimit1Text.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.TimeLimit1Text.Size = New System.Drawing.Size(57, 13)
-		Me.TimeLimit1Text.TabIndex = 5
-		Me.TimeLimit1Text.Text = "0"
-		Me.TimeLimit1Text.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+		Me.Lambda1Text.AcceptsReturn = True
+		Me.Lambda1Text.BackColor = System.Drawing.SystemColors.Control
+		Me.Lambda1Text.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me.Lambda1Text.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me.Lambda1Text.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Lambda1Text.ForeColor = System.Drawing.SystemColors.WindowText
+		Me.Lambda1Text.Location = New System.Drawing.Point(96, 88)
+		Me.Lambda1Text.MaxLength = 3
+		Me.Lambda1Text.Name = "tl1"
+		Me.Lambda1Text.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.Lambda1Text.Size = New System.Drawing.Size(57, 13)
+		Me.Lambda1Text.TabIndex = 5
+		Me.Lambda1Text.Text = "0"
+		Me.Lambda1Text.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
 		'
 		'Frame2
 		'
@@ -950,22 +950,22 @@ Partial Class DataMonitorForm
 		Me.DataReportEnabled.TabIndex = 10
 		Me.DataReportEnabled.UseVisualStyleBackColor = False
 		'
-		'MemoryMap
+		'MapPressureText
 		'
-		Me.MemoryMap.AcceptsReturn = True
-		Me.MemoryMap.BackColor = System.Drawing.SystemColors.Control
-		Me.MemoryMap.BorderStyle = System.Windows.Forms.BorderStyle.None
-		Me.MemoryMap.Cursor = System.Windows.Forms.Cursors.IBeam
-		Me.MemoryMap.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.MemoryMap.ForeColor = System.Drawing.SystemColors.WindowText
-		Me.MemoryMap.Location = New System.Drawing.Point(104, 48)
-		Me.MemoryMap.MaxLength = 3
-		Me.MemoryMap.Name = "map"
-		Me.MemoryMap.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.MemoryMap.Size = New System.Drawing.Size(41, 13)
-		Me.MemoryMap.TabIndex = 8
-		Me.MemoryMap.Text = "0"
-		Me.MemoryMap.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+		Me.MapPressureText.AcceptsReturn = True
+		Me.MapPressureText.BackColor = System.Drawing.SystemColors.Control
+		Me.MapPressureText.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me.MapPressureText.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me.MapPressureText.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.MapPressureText.ForeColor = System.Drawing.SystemColors.WindowText
+		Me.MapPressureText.Location = New System.Drawing.Point(104, 48)
+		Me.MapPressureText.MaxLength = 3
+		Me.MapPressureText.Name = "map"
+		Me.MapPressureText.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.MapPressureText.Size = New System.Drawing.Size(41, 13)
+		Me.MapPressureText.TabIndex = 8
+		Me.MapPressureText.Text = "0"
+		Me.MapPressureText.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
 		'
 		'RpmDataText
 		'
@@ -1001,39 +1001,39 @@ Partial Class DataMonitorForm
 		Me.prail.Text = "0"
 		Me.prail.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
 		'
-		'TransitionId
+		'WaterTemperatureText
 		'
-		Me.TransitionId.AcceptsReturn = True
-		Me.TransitionId.BackColor = System.Drawing.SystemColors.Control
-		Me.TransitionId.BorderStyle = System.Windows.Forms.BorderStyle.None
-		Me.TransitionId.Cursor = System.Windows.Forms.Cursors.IBeam
-		Me.TransitionId.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.TransitionId.ForeColor = System.Drawing.SystemColors.WindowText
-		Me.TransitionId.Location = New System.Drawing.Point(104, 136)
-		Me.TransitionId.MaxLength = 0
-		Me.TransitionId.Name = "trid"
-		Me.TransitionId.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.TransitionId.Size = New System.Drawing.Size(41, 13)
-		Me.TransitionId.TabIndex = 3
-		Me.TransitionId.Text = "0"
-		Me.TransitionId.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+		Me.WaterTemperatureText.AcceptsReturn = True
+		Me.WaterTemperatureText.BackColor = System.Drawing.SystemColors.Control
+		Me.WaterTemperatureText.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me.WaterTemperatureText.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me.WaterTemperatureText.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.WaterTemperatureText.ForeColor = System.Drawing.SystemColors.WindowText
+		Me.WaterTemperatureText.Location = New System.Drawing.Point(104, 136)
+		Me.WaterTemperatureText.MaxLength = 0
+		Me.WaterTemperatureText.Name = "trid"
+		Me.WaterTemperatureText.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.WaterTemperatureText.Size = New System.Drawing.Size(41, 13)
+		Me.WaterTemperatureText.TabIndex = 3
+		Me.WaterTemperatureText.Text = "0"
+		Me.WaterTemperatureText.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
 		'
-		'TargetPlaneText
+		'GasTemperatureText
 		'
-		Me.TargetPlaneText.AcceptsReturn = True
-		Me.TargetPlaneText.BackColor = System.Drawing.SystemColors.Control
-		Me.TargetPlaneText.BorderStyle = System.Windows.Forms.BorderStyle.None
-		Me.TargetPlaneText.Cursor = System.Windows.Forms.Cursors.IBeam
-		Me.TargetPlaneText.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.TargetPlaneText.ForeColor = System.Drawing.SystemColors.WindowText
-		Me.TargetPlaneText.Location = New System.Drawing.Point(104, 152)
-		Me.TargetPlaneText.MaxLength = 0
-		Me.TargetPlaneText.Name = "tgpl"
-		Me.TargetPlaneText.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.TargetPlaneText.Size = New System.Drawing.Size(41, 13)
-		Me.TargetPlaneText.TabIndex = 2
-		Me.TargetPlaneText.Text = "0"
-		Me.TargetPlaneText.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+		Me.GasTemperatureText.AcceptsReturn = True
+		Me.GasTemperatureText.BackColor = System.Drawing.SystemColors.Control
+		Me.GasTemperatureText.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me.GasTemperatureText.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me.GasTemperatureText.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.GasTemperatureText.ForeColor = System.Drawing.SystemColors.WindowText
+		Me.GasTemperatureText.Location = New System.Drawing.Point(104, 152)
+		Me.GasTemperatureText.MaxLength = 0
+		Me.GasTemperatureText.Name = "tgpl"
+		Me.GasTemperatureText.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.GasTemperatureText.Size = New System.Drawing.Size(41, 13)
+		Me.GasTemperatureText.TabIndex = 2
+		Me.GasTemperatureText.Text = "0"
+		Me.GasTemperatureText.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
 		'
 		'Command5
 		'
@@ -1066,9 +1066,9 @@ Partial Class DataMonitorForm
 		Me.DataMemoryGroupBox.Controls.Add(Me.Line4Ready)
 		Me.DataMemoryGroupBox.Controls.Add(Me.Line3Ready)
 		Me.DataMemoryGroupBox.Controls.Add(Me.Line2Ready)
-		Me.DataMemoryGroupBox.Controls.Add(Me.OutputVoltageText)
-		Me.DataMemoryGroupBox.Controls.Add(Me.EraseAddressText)
-		Me.DataMemoryGroupBox.Controls.Add(Me.EditText)
+		Me.DataMemoryGroupBox.Controls.Add(Me.OutputValueText)
+		Me.DataMemoryGroupBox.Controls.Add(Me.EepromAddressText)
+		Me.DataMemoryGroupBox.Controls.Add(Me.EepromDataText)
 		Me.DataMemoryGroupBox.Controls.Add(Me.EepromUpdateFlag)
 		Me.DataMemoryGroupBox.Controls.Add(Me.XText)
 		Me.DataMemoryGroupBox.Controls.Add(Me.NctEnabled)
@@ -1280,46 +1280,46 @@ Partial Class DataMonitorForm
 		Me.Line2Ready.Text = "Check2"
 		Me.Line2Ready.UseVisualStyleBackColor = False
 		'
-		'OutputVoltageText
+		'OutputValueText
 		'
-		Me.OutputVoltageText.AcceptsReturn = True
-		Me.OutputVoltageText.BackColor = System.Drawing.SystemColors.Window
-		Me.OutputVoltageText.Cursor = System.Windows.Forms.Cursors.IBeam
-		Me.OutputVoltageText.ForeColor = System.Drawing.SystemColors.WindowText
-		Me.OutputVoltageText.Location = New System.Drawing.Point(96, 40)
-		Me.OutputVoltageText.MaxLength = 0
-		Me.OutputVoltageText.Name = "outv"
-		Me.OutputVoltageText.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.OutputVoltageText.Size = New System.Drawing.Size(33, 20)
-		Me.OutputVoltageText.TabIndex = 21
+		Me.OutputValueText.AcceptsReturn = True
+		Me.OutputValueText.BackColor = System.Drawing.SystemColors.Window
+		Me.OutputValueText.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me.OutputValueText.ForeColor = System.Drawing.SystemColors.WindowText
+		Me.OutputValueText.Location = New System.Drawing.Point(96, 40)
+		Me.OutputValueText.MaxLength = 0
+		Me.OutputValueText.Name = "outv"
+		Me.OutputValueText.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.OutputValueText.Size = New System.Drawing.Size(33, 20)
+		Me.OutputValueText.TabIndex = 21
 		'
-		'EraseAddressText
+		'EepromAddressText
 		'
-		Me.EraseAddressText.AcceptsReturn = True
-		Me.EraseAddressText.BackColor = System.Drawing.SystemColors.Window
-		Me.EraseAddressText.Cursor = System.Windows.Forms.Cursors.IBeam
-		Me.EraseAddressText.ForeColor = System.Drawing.SystemColors.WindowText
-		Me.EraseAddressText.Location = New System.Drawing.Point(24, 56)
-		Me.EraseAddressText.MaxLength = 0
-		Me.EraseAddressText.Name = "eadd"
-		Me.EraseAddressText.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.EraseAddressText.Size = New System.Drawing.Size(17, 20)
-		Me.EraseAddressText.TabIndex = 20
-		Me.EraseAddressText.Text = "0"
+		Me.EepromAddressText.AcceptsReturn = True
+		Me.EepromAddressText.BackColor = System.Drawing.SystemColors.Window
+		Me.EepromAddressText.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me.EepromAddressText.ForeColor = System.Drawing.SystemColors.WindowText
+		Me.EepromAddressText.Location = New System.Drawing.Point(24, 56)
+		Me.EepromAddressText.MaxLength = 0
+		Me.EepromAddressText.Name = "eadd"
+		Me.EepromAddressText.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.EepromAddressText.Size = New System.Drawing.Size(17, 20)
+		Me.EepromAddressText.TabIndex = 20
+		Me.EepromAddressText.Text = "0"
 		'
-		'EditText
+		'EepromDataText
 		'
-		Me.EditText.AcceptsReturn = True
-		Me.EditText.BackColor = System.Drawing.SystemColors.Window
-		Me.EditText.Cursor = System.Windows.Forms.Cursors.IBeam
-		Me.EditText.ForeColor = System.Drawing.SystemColors.WindowText
-		Me.EditText.Location = New System.Drawing.Point(8, 56)
-		Me.EditText.MaxLength = 0
-		Me.EditText.Name = "edt"
-		Me.EditText.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.EditText.Size = New System.Drawing.Size(17, 20)
-		Me.EditText.TabIndex = 19
-		Me.EditText.Text = "0"
+		Me.EepromDataText.AcceptsReturn = True
+		Me.EepromDataText.BackColor = System.Drawing.SystemColors.Window
+		Me.EepromDataText.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me.EepromDataText.ForeColor = System.Drawing.SystemColors.WindowText
+		Me.EepromDataText.Location = New System.Drawing.Point(8, 56)
+		Me.EepromDataText.MaxLength = 0
+		Me.EepromDataText.Name = "edt"
+		Me.EepromDataText.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.EepromDataText.Size = New System.Drawing.Size(17, 20)
+		Me.EepromDataText.TabIndex = 19
+		Me.EepromDataText.Text = "0"
 		'
 		'EepromUpdateFlag
 		'

@@ -38,12 +38,12 @@ Partial Class DataMonitorForm
         If EepromUpdateFlag.Checked Then eeup_protocol()
         ' Only 0 to 255 is sent, as one character; Val of empty text is 0, so with WriteButton
         ' enabled an empty box still sends Chr(0).
-        If Val(OutputVoltageText.Text) > -1 And Val(OutputVoltageText.Text) < 256 Then
-            der = Chr(Val(OutputVoltageText.Text))
+        If Val(OutputValueText.Text) > -1 And Val(OutputValueText.Text) < 256 Then
+            der = Chr(Val(OutputValueText.Text))
             If M3EXP.WriteButton.Enabled Then
                 CommPort.Output = der
             Else
-                If OutputVoltageText.Text <> "" Then
+                If OutputValueText.Text <> "" Then
                     CommPort.Output = der
                     M3EXP.txled.Image = My.Resources.led_piccolo_rosso
                 End If
@@ -51,8 +51,8 @@ Partial Class DataMonitorForm
         End If
     End Sub
 
-    Private Sub map_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MemoryMap.TextChanged
-        If Val(MemoryMap.Text) > 0 Then
+    Private Sub MapPressureText_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MapPressureText.TextChanged
+        If Val(MapPressureText.Text) > 0 Then
             Exit Sub
         End If
     End Sub
@@ -165,17 +165,17 @@ Partial Class DataMonitorForm
         Str(Position - 1) = C
     End Sub
 
-    Private Sub TXRT_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TransmitRetryTimer.Tick
+    Private Sub TransmitRetryTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TransmitRetryTimer.Tick
     End Sub
 
 
     Private Sub SendDataTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SendDataTimer.Tick
         Dim der As String
-        If Val(OutputVoltageText.Text) > -1 And Val(OutputVoltageText.Text) < 256 Then
-            der = Chr(Val(OutputVoltageText.Text))
+        If Val(OutputValueText.Text) > -1 And Val(OutputValueText.Text) < 256 Then
+            der = Chr(Val(OutputValueText.Text))
             If M3EXP.WriteButton.Enabled Then
             Else
-                If OutputVoltageText.Text <> "" Then
+                If OutputValueText.Text <> "" Then
                     CommPort.Output = der
                     M3EXP.txled.Image = My.Resources.led_piccolo_rosso
                 End If
@@ -185,7 +185,7 @@ Partial Class DataMonitorForm
         SendDataTimer.Enabled = False
     End Sub
 
-    Private Sub fupt_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirmwareUpdateTimer.Tick
+    Private Sub FirmwareUpdateTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirmwareUpdateTimer.Tick
     End Sub
 
     Private Sub newuptime_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles newuptime.Tick
@@ -230,6 +230,6 @@ Partial Class DataMonitorForm
         all_upload()
     End Sub
 
-    Private Sub dtREP_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub DataMonitorForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     End Sub
 End Class

@@ -18,28 +18,28 @@ Partial Friend Class DataMonitorForm
 
         ' One state flag is expected to be set. If none is set, control falls into L0, which
         ' counts a failed packet and returns to the start state.
-        If Motor1Enabled Then GoTo L71
-        If daen Then GoTo L74
-        If Motor2Enabled Then GoTo L72
-        If dden Then GoTo L75
-        If Motor3Enabled Then GoTo L73
+        If ExpectStart Then GoTo L71
+        If ExpectAddress Then GoTo L74
+        If ExpectSeparator Then GoTo L72
+        If ExpectData Then GoTo L75
+        If ExpectEnd Then GoTo L73
 
 ' A failure drops the offending byte itself. A frame can only resync on the next 165 or 169.
 L0:     datacom.Text = "0"
-        Motor1Enabled = True
-        daen = False
-        Motor2Enabled = False
-        dden = False
-        Motor3Enabled = False
+        ExpectStart = True
+        ExpectAddress = False
+        ExpectSeparator = False
+        ExpectData = False
+        ExpectEnd = False
         M3EXP.FailedPack = M3EXP.FailedPack + 1
         GoTo L76
 L1:
         Binario(datatx.Text)
         ' After 99 the next value shown is 2, since 1 is immediately incremented.
-        If M3EXP.ToolStripStatusLabel1.Value = 99 Then M3EXP.ToolStripStatusLabel1.Value = 1
+        If M3EXP.FrameProgressBar.Value = 99 Then M3EXP.FrameProgressBar.Value = 1
 
 
-        M3EXP.ToolStripStatusLabel1.Value = M3EXP.ToolStripStatusLabel1.Value + 1
+        M3EXP.FrameProgressBar.Value = M3EXP.FrameProgressBar.Value + 1
 
 
         If rxtoggle = True Then
@@ -58,11 +58,11 @@ L1:
 
         ' Return to the start state before dispatching, so the next byte opens a new frame
         ' whatever the handler does.
-        Motor1Enabled = True
-        daen = False
-        Motor2Enabled = False
-        dden = False
-        Motor3Enabled = False
+        ExpectStart = True
+        ExpectAddress = False
+        ExpectSeparator = False
+        ExpectData = False
+        ExpectEnd = False
 
 
 
@@ -343,18 +343,18 @@ L15:
         usstupld()
         GoTo L76
 L17:
-        If OutputVoltageText.Text = "" Then
+        If OutputValueText.Text = "" Then
             M3EXP.txled.Image = My.Resources.Resources.led_piccolo_grigio
         End If
         ' An echoed value equal to the pending output voltage acknowledges it: the tx LED goes
         ' grey and the pending text is cleared.
-        If datatx.Text = OutputVoltageText.Text Then
+        If datatx.Text = OutputValueText.Text Then
 
         Else
             GoTo L76
         End If
         M3EXP.txled.Image = My.Resources.Resources.led_piccolo_grigio
-        OutputVoltageText.Text = ""
+        OutputValueText.Text = ""
         GoTo L76
 
 L99:
@@ -467,7 +467,7 @@ L29:
 
 L33:
         GasTemperature = GetTemp(datatx.Text)
-        TargetPlaneText.Text = GasTemperature
+        GasTemperatureText.Text = GasTemperature
         Dim TGas0 As Object
 
         TGas0 = GetTemp(GasTemperature)
@@ -476,11 +476,11 @@ L33:
 
 L34:
 
-        TransitionId.Text = datatx.Text
+        WaterTemperatureText.Text = datatx.Text
 
         WaterTemperature = GetTemp(datatx.Text)
 
-        TransitionId.Text = WaterTemperature
+        WaterTemperatureText.Text = WaterTemperature
 
         GoTo L76
 L35:
@@ -493,12 +493,12 @@ L35:
 L36:
 
         Lambda1 = GetVolt(datatx.Text)
-        TimeLimit1Text.Text = Lambda1
+        Lambda1Text.Text = Lambda1
 
         GoTo L76
 L37:
         Lambda2 = GetVolt(datatx.Text)
-        TimeLimit2Text.Text = Lambda2
+        Lambda2Text.Text = Lambda2
         GoTo L76
 L38:
 
@@ -515,17 +515,17 @@ L38:
         GoTo L76
 L39:
 
-        MapVoltage = GetPressFromADCVal(datatx.Text)
-        MemoryMap.Text = MapVoltage
+        MapPressure = GetPressFromADCVal(datatx.Text)
+        MapPressureText.Text = MapPressure
 
 
         GoTo L76
 L40:
 
         ' Tenths, e.g. 45 gives 4.5.
-        PetrolInjectionTemp = (datatx.Text / 10)
+        PetrolInjectionTime = (datatx.Text / 10)
 
-        ItTextBox.Text = PetrolInjectionTemp
+        PetrolInjectionTimeText.Text = PetrolInjectionTime
 
 
         GoTo L76
@@ -538,14 +538,14 @@ L41:
             ' The data is offset by 128 in tenths, e.g. 138 gives +1.0 and 118 gives -1.0. It is
             ' added to the last value from address 139, so the result is only current if 139 came
             ' first.
-            GasInjectionTemp = PetrolInjectionTemp + ((datatx.Text - 128) / 10)
+            GasInjectionTime = PetrolInjectionTime + ((datatx.Text - 128) / 10)
 
             GasTrim = (datatx.Text - 128) / 10
 
-            TemplateText.Text = GasInjectionTemp
+            GasInjectionTimeText.Text = GasInjectionTime
         Else
-            GasInjectionTemp = 0
-            TemplateText.Text = 0
+            GasInjectionTime = 0
+            GasInjectionTimeText.Text = 0
             GasTrim = 0
 
         End If
@@ -631,17 +631,17 @@ L71:
         Select Case datacom.Text
 
             Case "165"
-                daen = True
-                Motor1Enabled = False
-                Motor2Enabled = False
-                dden = False
-                Motor3Enabled = False
+                ExpectAddress = True
+                ExpectStart = False
+                ExpectSeparator = False
+                ExpectData = False
+                ExpectEnd = False
             Case "169"
-                daen = True
-                Motor1Enabled = False
-                Motor2Enabled = False
-                dden = False
-                Motor3Enabled = False
+                ExpectAddress = True
+                ExpectStart = False
+                ExpectSeparator = False
+                ExpectData = False
+                ExpectEnd = False
 
             Case Else
                 GoTo L0
@@ -653,11 +653,11 @@ L72:
 
             ' Only the separator 53 may follow the address; any other byte fails the frame.
             Case "53"
-                daen = False
-                Motor1Enabled = False
-                Motor2Enabled = False
-                dden = True
-                Motor3Enabled = False
+                ExpectAddress = False
+                ExpectStart = False
+                ExpectSeparator = False
+                ExpectData = True
+                ExpectEnd = False
 
             Case Else
                 GoTo L0
@@ -669,11 +669,11 @@ L73:
             ' The closing byte must be 170. datacom is reset to "0" before decoding, so a repeated
             ' call without a new byte is ignored.
             Case "170"
-                daen = False
-                Motor1Enabled = False
-                Motor2Enabled = False
-                dden = False
-                Motor3Enabled = False
+                ExpectAddress = False
+                ExpectStart = False
+                ExpectSeparator = False
+                ExpectData = False
+                ExpectEnd = False
                 datacom.Text = "0"
                 GoTo L1
             Case Else
@@ -689,11 +689,11 @@ L74:
         ' The address is kept as text in AddressText and read back by the dispatch once the frame
         ' closes.
         AddressText.Text = i
-        daen = False
-        Motor1Enabled = False
-        Motor2Enabled = True
-        dden = False
-        Motor3Enabled = False
+        ExpectAddress = False
+        ExpectStart = False
+        ExpectSeparator = True
+        ExpectData = False
+        ExpectEnd = False
         GoTo L76
 
 L75:
@@ -701,11 +701,11 @@ L75:
         i10 = datacom.Text
         ' Stored in datatx for the handlers; it is not decoded until the end byte is checked.
         datatx.Text = i10
-        daen = False
-        Motor1Enabled = False
-        Motor2Enabled = False
-        dden = False
-        Motor3Enabled = True
+        ExpectAddress = False
+        ExpectStart = False
+        ExpectSeparator = False
+        ExpectData = False
+        ExpectEnd = True
 
 
 L76:

@@ -4,7 +4,7 @@ Imports System.Windows.Forms
 Partial Friend Class DataMonitorForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub co_OnComm(ByVal sender As Object, ByVal e As System.EventArgs) Handles CommPort.OnComm
+    Private Sub CommPort_OnComm(ByVal sender As Object, ByVal e As System.EventArgs) Handles CommPort.OnComm
         Dim recd As String
         recd = CommPort.Input
         ' Asc fails on an empty string and shows only the first character's code; empty input

@@ -65,10 +65,10 @@ Partial Friend Class DataMonitorForm
     Public WithEvents Label37 As System.Windows.Forms.Label
     Public WithEvents Label36 As System.Windows.Forms.Label
     Public WithEvents GroupBn As System.Windows.Forms.GroupBox
-    Public WithEvents TemplateText As System.Windows.Forms.TextBox
-    Public WithEvents ItTextBox As System.Windows.Forms.TextBox
-    Public WithEvents TimeLimit2Text As System.Windows.Forms.TextBox
-    Public WithEvents TimeLimit1Text As System.Windows.Forms.TextBox
+    Public WithEvents GasInjectionTimeText As System.Windows.Forms.TextBox
+    Public WithEvents PetrolInjectionTimeText As System.Windows.Forms.TextBox
+    Public WithEvents Lambda2Text As System.Windows.Forms.TextBox
+    Public WithEvents Lambda1Text As System.Windows.Forms.TextBox
     Public WithEvents AddressText As System.Windows.Forms.TextBox
     Public WithEvents datatx As System.Windows.Forms.TextBox
     Public WithEvents datacom As System.Windows.Forms.TextBox
@@ -93,11 +93,11 @@ Partial Friend Class DataMonitorForm
     ''' As a Short, this wraps at nothing and throws OverflowException outside -32768 to 32767.
     ''' </summary>
     Dim stf As Short
-    Public Motor1Enabled As Boolean
-    Public daen As Boolean
-    Public Motor2Enabled As Boolean
-    Public dden As Boolean
-    Public Motor3Enabled As Boolean
+    Public ExpectStart As Boolean
+    Public ExpectAddress As Boolean
+    Public ExpectSeparator As Boolean
+    Public ExpectData As Boolean
+    Public ExpectEnd As Boolean
     Public pdis As Boolean
     Public RPM As Integer
     ''' <summary>
@@ -105,12 +105,12 @@ Partial Friend Class DataMonitorForm
     ''' when an operation runs. Until assigned they are Nothing, which late-bound arithmetic treats
     ''' as zero.
     ''' </summary>
-    Public MapVoltage As Object
+    Public MapPressure As Object
     Public Pgas As Object
     Public GasTemperature As Integer
     Public WaterTemperature As Integer
-    Public PetrolInjectionTemp As Object
-    Public GasInjectionTemp As Object
+    Public PetrolInjectionTime As Object
+    Public GasInjectionTime As Object
     Public GasTrim As Object
     Public Lambda1 As Object
     Public Lambda2 As Object

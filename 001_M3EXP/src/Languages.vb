@@ -193,7 +193,7 @@ errore:
     ''' DataVX=24 shows 24*8*5 = 960 Bit/sec. DataVX is cleared after each tick.
     ''' </summary>
     Private Sub CensVel_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CensVel.Tick
-        ToolStripStatusLabel1.ToolTipText = CStr((DataVX * 8) * 5) & " Bit/sec"
+        FrameProgressBar.ToolTipText = CStr((DataVX * 8) * 5) & " Bit/sec"
         IntSpeed = CStr((DataVX * 8) * 5) & " Bit/sec"
         Dim failed, success, totalx As Integer
         ' Ticks with no data raise latenza. Ticks with data don't reset it, so connect is cleared
@@ -269,13 +269,13 @@ errore:
         If DataMonitorForm.ExpectLn3R Then g3s.Image = My.Resources.led_piccolo_verde Else g3s.Image = My.Resources.led_piccolo_grigio
         If DataMonitorForm.ExpectLn4R Then g4s.Image = My.Resources.led_piccolo_verde Else g4s.Image = My.Resources.led_piccolo_grigio
     End Sub
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ssound.CheckedChanged, CheckBox1.CheckedChanged, CheckBox2.CheckedChanged, CheckBox3.CheckedChanged, CheckBox4.CheckedChanged, CheckBox5.CheckedChanged, CheckBox6.CheckedChanged, CheckBox7.CheckedChanged, CheckBox8.CheckedChanged, CheckBox9.CheckedChanged, CheckBox10.CheckedChanged, CheckBox11.CheckedChanged, CheckBox12.CheckedChanged, CheckBox15.CheckedChanged, CheckBox16.CheckedChanged
-        meckstyle(sender)
+    Private Sub LedCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ssound.CheckedChanged, CheckBox1.CheckedChanged, CheckBox2.CheckedChanged, CheckBox3.CheckedChanged, CheckBox4.CheckedChanged, CheckBox5.CheckedChanged, CheckBox6.CheckedChanged, CheckBox7.CheckedChanged, CheckBox8.CheckedChanged, CheckBox9.CheckedChanged, CheckBox10.CheckedChanged, CheckBox11.CheckedChanged, CheckBox12.CheckedChanged, CheckBox15.CheckedChanged, CheckBox16.CheckedChanged
+        ShowCheckLed(sender)
     End Sub
     ''' <summary>
     ''' Shared handler. The sender must be a CheckBox, and its image acts as an on/off LED.
     ''' </summary>
-    Sub meckstyle(ByVal ck As CheckBox)
+    Sub ShowCheckLed(ByVal ck As CheckBox)
         If ck.Checked Then
             ck.Image = My.Resources.led_piccolo_verde
         Else
@@ -287,7 +287,7 @@ errore:
     End Sub
     ''' <summary>
     ''' Both buttons stay disabled until readtime_Tick re-enables them. The upload itself is started
-    ''' by dtREP's UPLOADSTART timer.
+    ''' by DataMonitorForm's UPLOADSTART timer.
     ''' </summary>
     Private Sub WriteButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WriteButton.Click
         WriteButton.Enabled = False
@@ -331,10 +331,10 @@ errore:
     ''' Assigning the text to an Integer throws on non-numeric text, so the combo may hold only
     ''' numbers.
     ''' </summary>
-    Private Sub ts_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SwapTemperatureCombo.SelectedIndexChanged
+    Private Sub SwapTemperatureCombo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SwapTemperatureCombo.SelectedIndexChanged
         Tswap = SwapTemperatureCombo.Text
     End Sub
-    Private Sub tac_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ColdTemperatureCombo.SelectedIndexChanged
+    Private Sub ColdTemperatureCombo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ColdTemperatureCombo.SelectedIndexChanged
         ' Same numeric rule as SwapTemperatureCombo.
         Tcold = ColdTemperatureCombo.Text
     End Sub
@@ -349,10 +349,10 @@ errore:
         GoURL = ShellExecute(0, vbNullString, DestUrl, vbNullString, vbNullString, SW_SHOWNORMAL)
 
     End Function
-    Private Sub LinkLabel8_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles WebLink.LinkClicked
+    Private Sub WebLink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles WebLink.LinkClicked
         GoURL(WebLink.Text)
     End Sub
-    Private Sub LinkLabel9_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles EmailLink.LinkClicked
+    Private Sub EmailLink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles EmailLink.LinkClicked
         ' The mailto: prefix opens the mail client instead of a browser.
         GoURL("mailto:" & EmailLink.Text)
     End Sub
@@ -365,7 +365,7 @@ errore:
 
 
     ''' <summary>
-    ''' Runs once, then hands off to dtREP's ReadWait timer, the same path as the Read button.
+    ''' Runs once, then hands off to DataMonitorForm's ReadWait timer, the same path as the Read button.
     ''' </summary>
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         Timer2.Enabled = False
@@ -386,13 +386,13 @@ errore:
         ConnectionLog()
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        DataMonitorForm.OutputVoltageText.Text = "45"
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        DataMonitorForm.OutputValueText.Text = "45"
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
 
-        DataMonitorForm.OutputVoltageText.Text = "16"
+        DataMonitorForm.OutputValueText.Text = "16"
     End Sub
 
     Private Sub LinkLabel5_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)

@@ -23,9 +23,9 @@ Partial Public Class M3EXP
                     Chart2.NValues = 100
 
                     ' Each reading becomes a percent of its configured range, e.g. MapMin 0,
-                    ' MapMax 2.5 and Mapv 1.25 give 50. A zero-width range divides by zero and is
+                    ' MapMax 2.5 and MapPressure 1.25 give 50. A zero-width range divides by zero and is
                     ' swallowed by the Catch below.
-                    Chart2.Value(0, Chart2.NValues - 1) = (DataMonitorForm.MapVoltage - M3EXP_core.MapMin) / ((M3EXP_core.MapMax - M3EXP_core.MapMin) / 100)
+                    Chart2.Value(0, Chart2.NValues - 1) = (DataMonitorForm.MapPressure - M3EXP_core.MapMin) / ((M3EXP_core.MapMax - M3EXP_core.MapMin) / 100)
                     Chart2.Value(1, Chart2.NValues - 1) = (DataMonitorForm.Pgas - M3EXP_core.PrailMin) / ((M3EXP_core.PrailMax - M3EXP_core.PrailMin) / 100)
 
 
@@ -33,9 +33,9 @@ Partial Public Class M3EXP
                     Chart2.Value(3, Chart2.NValues - 1) = (DataMonitorForm.WaterTemperature - M3EXP_core.TempMin) / ((M3EXP_core.TempMax - M3EXP_core.TempMin) / 100)
 
                     ' Injection times are plotted as value / 0.3, so 15 plots at 50.
-                    Chart2.Value(4, Chart2.NValues - 1) = DataMonitorForm.PetrolInjectionTemp / 0.3
+                    Chart2.Value(4, Chart2.NValues - 1) = DataMonitorForm.PetrolInjectionTime / 0.3
 
-                    Chart2.Value(5, Chart2.NValues - 1) = DataMonitorForm.GasInjectionTemp / 0.3
+                    Chart2.Value(5, Chart2.NValues - 1) = DataMonitorForm.GasInjectionTime / 0.3
 
                     ' Lambda arrives in mV and LambdaMin/LambdaMax are in volts, hence / 1000
                     ' before scaling. With range 0..1, 450 mV plots at 45.
@@ -69,14 +69,14 @@ Partial Public Class M3EXP
                     ' point at index 0.
                     Chart2.NValues = 1
 
-                    Chart2.Value(0, 0) = (DataMonitorForm.MapVoltage - M3EXP_core.MapMin) / ((M3EXP_core.MapMax - M3EXP_core.MapMin) / 100)
+                    Chart2.Value(0, 0) = (DataMonitorForm.MapPressure - M3EXP_core.MapMin) / ((M3EXP_core.MapMax - M3EXP_core.MapMin) / 100)
                     Chart2.Value(1, 0) = (DataMonitorForm.Pgas - M3EXP_core.PrailMin) / ((M3EXP_core.PrailMax - M3EXP_core.PrailMin) / 100)
 
                     Chart2.Value(2, 0) = (DataMonitorForm.GasTemperature - M3EXP_core.TempMin) / ((M3EXP_core.TempMax - M3EXP_core.TempMin) / 100)
                     Chart2.Value(3, 0) = (DataMonitorForm.WaterTemperature - M3EXP_core.TempMin) / ((M3EXP_core.TempMax - M3EXP_core.TempMin) / 100)
 
-                    Chart2.Value(4, 0) = DataMonitorForm.PetrolInjectionTemp / 0.3
-                    Chart2.Value(5, 0) = DataMonitorForm.GasInjectionTemp / 0.3
+                    Chart2.Value(4, 0) = DataMonitorForm.PetrolInjectionTime / 0.3
+                    Chart2.Value(5, 0) = DataMonitorForm.GasInjectionTime / 0.3
 
 
                     Chart2.Value(6, Chart2.NValues - 1) = ((DataMonitorForm.Lambda1 / 1000) - M3EXP_core.LambdaMin) / ((M3EXP_core.LambdaMax - M3EXP_core.LambdaMin) / 100)
@@ -154,9 +154,9 @@ Partial Public Class M3EXP
         End Try
     End Sub
     Private Sub dcktimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dcktimer.Tick
-        ' Self-test sweep: _ignitionTicks climbs by 10 up to 100, then falls back to 0, ten ticks
+        ' Self-test sweep: _sweepPercent climbs by 10 up to 100, then falls back to 0, ten ticks
         ' each way.
-        If DownFlag = False Then _ignitionTicks = _ignitionTicks + 10 Else _ignitionTicks = _ignitionTicks - 10
+        If DownFlag = False Then _sweepPercent = _sweepPercent + 10 Else _sweepPercent = _sweepPercent - 10
         ' On the upward sweep the labels show their captions, and on the way down they show an
         ' all-segments "88.8" pattern.
         If DownFlag = False Then
@@ -199,10 +199,10 @@ Partial Public Class M3EXP
 
         ' The direction flips after the labels are drawn, so the tick that reaches 100 still shows
         ' captions.
-        If (_ignitionTicks = 100) And DownFlag = False Then DownFlag = True
+        If (_sweepPercent = 100) And DownFlag = False Then DownFlag = True
         ' At the bottom of the down sweep the test ends: the timer stops, the displays go to the
         ' disconnected state and connect is re-checked.
-        If (_ignitionTicks = 0) And DownFlag = True Then
+        If (_sweepPercent = 0) And DownFlag = True Then
             Label21.Visible = False
             dcktimer.Enabled = False
             INTMON.Text = Languages.GetWord("Disconnected")
@@ -221,15 +221,15 @@ Partial Public Class M3EXP
 
         ' Needle = Minimum + (Maximum - Minimum) * ticks / 100, e.g. range 0..8000 at 30 ticks
         ' gives 2400.
-        manometro_gas.Needle.Value = CType(manometro_gas.Needle.Minimum + ((manometro_gas.Needle.Maximum - manometro_gas.Needle.Minimum) / 100 * _ignitionTicks), Double)
+        manometro_gas.Needle.Value = CType(manometro_gas.Needle.Minimum + ((manometro_gas.Needle.Maximum - manometro_gas.Needle.Minimum) / 100 * _sweepPercent), Double)
 
-        Termometro_acqua.Needle.Value = CType(Termometro_acqua.Needle.Minimum + ((Termometro_acqua.Needle.Maximum - Termometro_acqua.Needle.Minimum) / 100 * _ignitionTicks), Double)
+        Termometro_acqua.Needle.Value = CType(Termometro_acqua.Needle.Minimum + ((Termometro_acqua.Needle.Maximum - Termometro_acqua.Needle.Minimum) / 100 * _sweepPercent), Double)
 
-        termometro_gas.Needle.Value = CType(termometro_gas.Needle.Minimum + ((termometro_gas.Needle.Maximum - termometro_gas.Needle.Minimum) / 100 * _ignitionTicks), Double)
+        termometro_gas.Needle.Value = CType(termometro_gas.Needle.Minimum + ((termometro_gas.Needle.Maximum - termometro_gas.Needle.Minimum) / 100 * _sweepPercent), Double)
 
-        contagiri.Needle.Value = CType(contagiri.Needle.Minimum + ((contagiri.Needle.Maximum - contagiri.Needle.Minimum) / 100 * _ignitionTicks), Double)
+        contagiri.Needle.Value = CType(contagiri.Needle.Minimum + ((contagiri.Needle.Maximum - contagiri.Needle.Minimum) / 100 * _sweepPercent), Double)
 
-        manometro_map.Needle.Value = CType(manometro_map.Needle.Minimum + ((manometro_map.Needle.Maximum - manometro_map.Needle.Minimum) / 100 * _ignitionTicks), Double)
+        manometro_map.Needle.Value = CType(manometro_map.Needle.Minimum + ((manometro_map.Needle.Maximum - manometro_map.Needle.Minimum) / 100 * _sweepPercent), Double)
 
     End Sub
     Sub Monitors(ByVal active As Boolean)
@@ -357,7 +357,7 @@ Partial Public Class M3EXP
 
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        DataMonitorForm.OutputVoltageText.Text = "16"
+        DataMonitorForm.OutputValueText.Text = "16"
     End Sub
     Private Sub CheckBox_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox9.CheckedChanged, CheckBox10.CheckedChanged, CheckBox11.CheckedChanged, CheckBox12.CheckedChanged, CheckBox15.CheckedChanged, CheckBox16.CheckedChanged
         GestisciStrumenti()

@@ -90,7 +90,7 @@ Partial Public Class M3EXP
     ''' <summary>
     ''' The side links: each shows its frame and hides the other three.
     ''' </summary>
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked, LinkLabel2.LinkClicked, LinkLabel3.LinkClicked, LinkLabel4.LinkClicked
+    Private Sub SideLink_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked, LinkLabel2.LinkClicked, LinkLabel3.LinkClicked, LinkLabel4.LinkClicked
         MonitFrame.Visible = sender Is LinkLabel1
         SetupFrame.Visible = sender Is LinkLabel2
         GroupBox21.Visible = sender Is LinkLabel3

@@ -42,7 +42,7 @@ Partial Public Class M3EXP
     ''' using = treat the two alike, but calling instance methods on Nothing throws.
     ''' </summary>
     Public CMSTAT As String
-    Private _ignitionTicks As Integer
+    Private _sweepPercent As Integer
     Public ComChar As String
     Public ComCharCountPostScaler As Integer
     Public ComCharStep As Integer

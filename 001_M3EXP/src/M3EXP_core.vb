@@ -441,10 +441,10 @@ Module M3EXP_core
     End Sub
     '***********Upload*********
     Public Sub all_upload()
-        ' eeupflag stays set until eeup_protocol has put the data value in outv, so only one byte
-        ' is queued at a time. eeupdc picks the field: 1 swap temperature at address 1, 2 cold
-        ' temperature at 2, 3 user byte at 16, 4 compresst at 17, 5 comdepresst at 18, 6 tacp at
-        ' 19. Each _tx moves eeupdc to the next step.
+        ' EepromUpdateFlag stays set until eeup_protocol has put the data value in OutputValueText,
+        ' so only one byte is queued at a time. EepromUpDataCount picks the field: 1 swap
+        ' temperature at address 1, 2 cold temperature at 2, 3 user byte at 16, 4 compresst at 17,
+        ' 5 comdepresst at 18, 6 tacp at 19. Each _tx moves EepromUpDataCount to the next step.
         If DataMonitorForm.EepromUpdateFlag.Checked = True Then Exit Sub
         Select Case DataMonitorForm.EepromUpDataCount.Text
             Case 1
@@ -479,38 +479,38 @@ Module M3EXP_core
                 pdgas = M3EXP.Comdepressv
                 pac = M3EXP.Pacv
 
-            ' Any other step, 0 included, parks the cycle at 0. Nothing is queued until eeupdc is
-            ' set to 1 again.
+            ' Any other step, 0 included, parks the cycle at 0. Nothing is queued until
+            ' EepromUpDataCount is set to 1 again.
             Case Else
                 DataMonitorForm.EepromUpDataCount.Text = 0
 
         End Select
     End Sub
     Public Sub ttres_tx()
-        DataMonitorForm.EraseAddressText.Text = "1"
+        DataMonitorForm.EepromAddressText.Text = "1"
         M3EXP.Tswap = Val(M3EXP.SwapTemperatureCombo.Text)
         Dim pp As Integer = SetTemp(M3EXP.Tswap)
-        DataMonitorForm.EditText.Text = pp
+        DataMonitorForm.EepromDataText.Text = pp
         DataMonitorForm.EepromUpdateFlag.Checked = True
         DataMonitorForm.EepromUpDataCount.Text = "2"
 
     End Sub
     '****************
     Public Sub tcold_tx()
-        DataMonitorForm.EraseAddressText.Text = "2"
+        DataMonitorForm.EepromAddressText.Text = "2"
         M3EXP.Tcold = Val(M3EXP.ColdTemperatureCombo.Text)
         Dim pp As Integer = SetTemp(M3EXP.Tcold)
-        DataMonitorForm.EditText.Text = pp
+        DataMonitorForm.EepromDataText.Text = pp
         DataMonitorForm.EepromUpdateFlag.Checked = True
         DataMonitorForm.EepromUpDataCount.Text = "3"
     End Sub
     '*****************
     Public Sub user_set()
-        ' usbyte runs first, so edt gets the byte built from the current controls.
+        ' usbyte runs first, so EepromDataText gets the byte built from the current controls.
         Call usbyte()
-        DataMonitorForm.EraseAddressText.Text = "16"
-        DataMonitorForm.EditText.Text = M3EXP.usst
-        Dim pp As Integer = CInt(DataMonitorForm.EditText.Text)
+        DataMonitorForm.EepromAddressText.Text = "16"
+        DataMonitorForm.EepromDataText.Text = M3EXP.usst
+        Dim pp As Integer = CInt(DataMonitorForm.EepromDataText.Text)
 
         DataMonitorForm.EepromUpdateFlag.Checked = True
         DataMonitorForm.EepromUpDataCount.Text = "4"
@@ -518,29 +518,29 @@ Module M3EXP_core
 
     '*****************
     Public Sub pressup_tx()
-        DataMonitorForm.EraseAddressText.Text = "17"
+        DataMonitorForm.EepromAddressText.Text = "17"
         Dim adc As Integer = GetADCValFromPress(M3EXP.compresst.Text)
         Dim pressval
         pressval = GetPressFromADCVal(adc)
-        DataMonitorForm.EditText.Text = adc
+        DataMonitorForm.EepromDataText.Text = adc
         DataMonitorForm.EepromUpdateFlag.Checked = True
         DataMonitorForm.EepromUpDataCount.Text = "5"
     End Sub
     Public Sub depressup_tx()
-        DataMonitorForm.EraseAddressText.Text = "18"
+        DataMonitorForm.EepromAddressText.Text = "18"
         Dim adc As Integer = GetADCValFromPress(M3EXP.comdepresst.Text)
         Dim pressval
-        DataMonitorForm.EditText.Text = adc
+        DataMonitorForm.EepromDataText.Text = adc
         DataMonitorForm.EepromUpdateFlag.Checked = True
         DataMonitorForm.EepromUpDataCount.Text = "6"
     End Sub
     Public Sub acompress_tx()
-        DataMonitorForm.EraseAddressText.Text = "19"
+        DataMonitorForm.EepromAddressText.Text = "19"
         Dim adc As Integer
         ' An empty field writes 0. Otherwise the value is offset by 1 before conversion: "0.5"
         ' becomes 1.5, so k = 150 and the count is 116.
         If M3EXP.tacp.Text = "" Then adc = 0 Else adc = GetADCValFromPress(CDbl(M3EXP.tacp.Text) + 1)
-        DataMonitorForm.EditText.Text = adc
+        DataMonitorForm.EepromDataText.Text = adc
         DataMonitorForm.EepromUpdateFlag.Checked = True
         DataMonitorForm.EepromUpDataCount.Text = "1"
         ' Going back to step 1 with eeupframe cleared means eeup_protocol stops calling all_upload
@@ -550,11 +550,12 @@ Module M3EXP_core
         M3EXP.ReadButton.Enabled = True
     End Sub
     ''' <summary>
-    ''' Sends one byte write as four values in outv: "12", the address from eadd, "15", then the
-    ''' data from edt. Each call moves on by one value, and only when outv is back to "" or "0".
+    ''' Sends one byte write as four values in OutputValueText: "12", the address from
+    ''' EepromAddressText, "15", then the data from EepromDataText. Each call moves on by one value,
+    ''' and only when OutputValueText is back to "" or "0".
     ''' </summary>
     Public Sub eeup_protocol()
-        Select Case DataMonitorForm.OutputVoltageText.Text
+        Select Case DataMonitorForm.OutputValueText.Text
             Case "", "0"
                 M3EXP.intmon2.Text = "WRITING.."
                 ' Text += 1 adds as a number, so "2" becomes 3. Any step outside 2 to 4 starts the
@@ -562,21 +563,22 @@ Module M3EXP_core
                 DataMonitorForm.eeupstep.Text += 1
                 Select Case DataMonitorForm.eeupstep.Text
                     Case 2
-                        DataMonitorForm.OutputVoltageText.Text = DataMonitorForm.EraseAddressText.Text
+                        DataMonitorForm.OutputValueText.Text = DataMonitorForm.EepromAddressText.Text
                     Case 3
-                        DataMonitorForm.OutputVoltageText.Text = "15"
+                        DataMonitorForm.OutputValueText.Text = "15"
                     Case 4
-                        DataMonitorForm.OutputVoltageText.Text = DataMonitorForm.EditText.Text
-                        ' Clearing eeupflag lets all_upload or idupload, called just below, queue
-                        ' the next byte in eadd and edt while outv still holds this data value.
+                        DataMonitorForm.OutputValueText.Text = DataMonitorForm.EepromDataText.Text
+                        ' Clearing EepromUpdateFlag lets all_upload or idupload, called just
+                        ' below, queue the next byte in EepromAddressText and EepromDataText while
+                        ' OutputValueText still holds this data value.
                         DataMonitorForm.eeupstep.Text = "0"
                         DataMonitorForm.EepromUpdateFlag.Checked = 0
                     Case Else
-                        DataMonitorForm.OutputVoltageText.Text = "12"
+                        DataMonitorForm.OutputValueText.Text = "12"
                 End Select
 
-            ' If the last value is still in outv, the step count drops to 0, so the next free call
-            ' restarts the byte from "12" instead of resuming.
+            ' If the last value is still in OutputValueText, the step count drops to 0, so the
+            ' next free call restarts the byte from "12" instead of resuming.
             Case Else
                 DataMonitorForm.eeupstep.Text = 0
 
@@ -621,24 +623,24 @@ Module M3EXP_core
             If Uploader.SerialCheckBox.Checked = True Then
                 ' Each character code goes to address stadd + i - 1, and the phase ends at address
                 ' spadd + 1. Past the end of IDECU, Mid gives "" and Asc throws, so the Catch ends
-                ' the phase early. With idck unchecked the phase is skipped at once.
-                DataMonitorForm.EditText.Text = Asc(Mid(Uploader.IDECU, i, 1))
+                ' the phase early. With SerialCheckBox unchecked the phase is skipped at once.
+                DataMonitorForm.EepromDataText.Text = Asc(Mid(Uploader.IDECU, i, 1))
                 DataMonitorForm.EepromUpdateFlag.Checked = True
-                DataMonitorForm.EraseAddressText.Text = (Uploader.stadd + (i - 1))
+                DataMonitorForm.EepromAddressText.Text = (Uploader.stadd + (i - 1))
 
-                If DataMonitorForm.EraseAddressText.Text <> (Uploader.spadd + 1) Then Exit Sub
+                If DataMonitorForm.EepromAddressText.Text <> (Uploader.spadd + 1) Then Exit Sub
             End If
 
             DataMonitorForm.eeupframe.Checked = False
             ' ecount goes back to 0, so the next phase starts again at stadd.
             Uploader.ecount = 0
-            DataMonitorForm.EraseAddressText.Text = 0
+            DataMonitorForm.EepromAddressText.Text = 0
             Uploader.statstep.Text += 1
 
         Catch
             DataMonitorForm.eeupframe.Checked = False
             Uploader.ecount = 0
-            DataMonitorForm.EraseAddressText.Text = 0
+            DataMonitorForm.EepromAddressText.Text = 0
             Uploader.statstep.Text += 1
 
         End Try
@@ -650,20 +652,20 @@ Module M3EXP_core
     Public Sub instid(ByVal i As Integer)
         Try
             DataMonitorForm.EepromUpdateFlag.Checked = True
-            DataMonitorForm.EraseAddressText.Text = (Uploader.stadd + (i - 1))
-            DataMonitorForm.EditText.Text = Asc(Mid(Uploader.IDinst, i, 1))
-            If DataMonitorForm.EraseAddressText.Text = (Uploader.spadd + 1) Then
+            DataMonitorForm.EepromAddressText.Text = (Uploader.stadd + (i - 1))
+            DataMonitorForm.EepromDataText.Text = Asc(Mid(Uploader.IDinst, i, 1))
+            If DataMonitorForm.EepromAddressText.Text = (Uploader.spadd + 1) Then
                 DataMonitorForm.eeupframe.Checked = False
                 Uploader.ecount = 0
-                DataMonitorForm.EraseAddressText.Text = 0
+                DataMonitorForm.EepromAddressText.Text = 0
                 Uploader.statstep.Text += 1
 
             End If
         Catch
             DataMonitorForm.eeupframe.Checked = False
             Uploader.ecount = 0
-            DataMonitorForm.EraseAddressText.Text = 0
-            DataMonitorForm.EditText.Text = 0
+            DataMonitorForm.EepromAddressText.Text = 0
+            DataMonitorForm.EepromDataText.Text = 0
             Uploader.statstep.Text += 1
 
         End Try
@@ -674,7 +676,7 @@ Module M3EXP_core
         Try
             If Uploader.InstDateCheckBox.Checked = True Then
                 DataMonitorForm.EepromUpdateFlag.Checked = True
-                DataMonitorForm.EraseAddressText.Text = (Uploader.stadd + (i - 1))
+                DataMonitorForm.EepromAddressText.Text = (Uploader.stadd + (i - 1))
                 Dim station As String
                 Dim value As Integer
                 station = Uploader.Datainst
@@ -682,17 +684,17 @@ Module M3EXP_core
                 ' and 7 for i = 1 to 3. Past the end, Mid gives "" and Val gives 0, so this phase
                 ' pads with zeros up to spadd instead of stopping.
                 value = Val(Mid(station, (i * 2) - 1, 2))
-                DataMonitorForm.EditText.Text = value
-                If DataMonitorForm.EraseAddressText.Text <> (Uploader.spadd + 1) Then Exit Sub
+                DataMonitorForm.EepromDataText.Text = value
+                If DataMonitorForm.EepromAddressText.Text <> (Uploader.spadd + 1) Then Exit Sub
             End If
             DataMonitorForm.eeupframe.Checked = False
             Uploader.ecount = 0
-            DataMonitorForm.EraseAddressText.Text = 0
+            DataMonitorForm.EepromAddressText.Text = 0
             Uploader.statstep.Text += 1
         Catch
             DataMonitorForm.eeupframe.Checked = False
             Uploader.ecount = 0
-            DataMonitorForm.EraseAddressText.Text = 0
+            DataMonitorForm.EepromAddressText.Text = 0
             Uploader.statstep.Text += 1
         End Try
     End Sub
@@ -732,7 +734,7 @@ Module M3EXP_core
         M3EXP.readtime.Enabled = False
         M3EXP.WriteButton.Enabled = False
         M3EXP.ReadButton.Enabled = False
-        DataMonitorForm.OutputVoltageText.Text = 52
+        DataMonitorForm.OutputValueText.Text = 52
         M3EXP.idecu = "        "
         M3EXP.serno.Text = "-"
         M3EXP.instdt.Text = "-"
@@ -863,7 +865,7 @@ Module M3EXP_core
     ''' application under the user's Documents.
     ''' </summary>
     Sub LogReport()
-        Dim stttt As System.IO.StreamWriter
+        Dim writer As System.IO.StreamWriter
         Dim FileNamePath As String = ""
         If Not System.IO.Directory.Exists(My.Application.Info.DirectoryPath & "\Logs\" & "Reports\") Then
             MkDir(My.Application.Info.DirectoryPath & "\Logs\" & "Reports\")
@@ -879,26 +881,26 @@ Module M3EXP_core
         Settings(5) = ".txt"
 
         FileNamePath = String.Concat(Settings)
-        stttt = New System.IO.StreamWriter(FileNamePath)
+        writer = New System.IO.StreamWriter(FileNamePath)
 
-        stttt.WriteLine(M3EXP.pers.nome_applicazione & " - Report Logs Generator")
-        stttt.WriteLine(Format(Now, "dd/MM/yyyy"))
-        stttt.WriteLine(Format(Now, "HH:mm:ss"))
-        stttt.WriteLine(rapp.Label1.Text)
-        stttt.WriteLine(rapp.Label2.Text)
-        stttt.WriteLine(rapp.Label3.Text)
-        stttt.WriteLine(rapp.Label4.Text)
-        stttt.WriteLine(rapp.Label5.Text)
-        stttt.WriteLine(rapp.Label6.Text)
-        stttt.WriteLine(rapp.Label7.Text)
-        stttt.WriteLine(rapp.Label8.Text)
-        stttt.WriteLine(rapp.Label9.Text)
-        stttt.WriteLine(rapp.Label10.Text)
-        stttt.WriteLine(rapp.Label12.Text & " : " & rapp.TextBox2.Text)
-        stttt.WriteLine(rapp.Label13.Text & " : " & rapp.TextBox3.Text)
-        stttt.WriteLine(rapp.Label14.Text & " : " & rapp.TextBox1.Text)
-        stttt.Close()
-        stttt = Nothing
+        writer.WriteLine(M3EXP.pers.nome_applicazione & " - Report Logs Generator")
+        writer.WriteLine(Format(Now, "dd/MM/yyyy"))
+        writer.WriteLine(Format(Now, "HH:mm:ss"))
+        writer.WriteLine(rapp.Label1.Text)
+        writer.WriteLine(rapp.Label2.Text)
+        writer.WriteLine(rapp.Label3.Text)
+        writer.WriteLine(rapp.Label4.Text)
+        writer.WriteLine(rapp.Label5.Text)
+        writer.WriteLine(rapp.Label6.Text)
+        writer.WriteLine(rapp.Label7.Text)
+        writer.WriteLine(rapp.Label8.Text)
+        writer.WriteLine(rapp.Label9.Text)
+        writer.WriteLine(rapp.Label10.Text)
+        writer.WriteLine(rapp.Label12.Text & " : " & rapp.TextBox2.Text)
+        writer.WriteLine(rapp.Label13.Text & " : " & rapp.TextBox3.Text)
+        writer.WriteLine(rapp.Label14.Text & " : " & rapp.TextBox1.Text)
+        writer.Close()
+        writer = Nothing
 
         Dim FileNamePath2 As String = ""
         If Not System.IO.Directory.Exists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & M3EXP.pers.nome_applicazione & "\Reports\") Then
@@ -916,26 +918,26 @@ Module M3EXP_core
         Settings2(7) = ".txt"
 
         FileNamePath2 = String.Concat(Settings2)
-        stttt = New System.IO.StreamWriter(FileNamePath2)
+        writer = New System.IO.StreamWriter(FileNamePath2)
 
-        stttt.WriteLine(M3EXP.pers.nome_applicazione & " - Report Logs Generator")
-        stttt.WriteLine(Format(Now, "dd/MM/yyyy"))
-        stttt.WriteLine(Format(Now, "HH:mm:ss"))
-        stttt.WriteLine(rapp.Label1.Text)
-        stttt.WriteLine(rapp.Label2.Text)
-        stttt.WriteLine(rapp.Label3.Text)
-        stttt.WriteLine(rapp.Label4.Text)
-        stttt.WriteLine(rapp.Label5.Text)
-        stttt.WriteLine(rapp.Label6.Text)
-        stttt.WriteLine(rapp.Label7.Text)
-        stttt.WriteLine(rapp.Label8.Text)
-        stttt.WriteLine(rapp.Label9.Text)
-        stttt.WriteLine(rapp.Label10.Text)
-        stttt.WriteLine(rapp.Label12.Text & " : " & rapp.TextBox2.Text)
-        stttt.WriteLine(rapp.Label13.Text & " : " & rapp.TextBox3.Text)
-        stttt.WriteLine(rapp.Label14.Text & " : " & rapp.TextBox1.Text)
-        stttt.Close()
-        stttt = Nothing
+        writer.WriteLine(M3EXP.pers.nome_applicazione & " - Report Logs Generator")
+        writer.WriteLine(Format(Now, "dd/MM/yyyy"))
+        writer.WriteLine(Format(Now, "HH:mm:ss"))
+        writer.WriteLine(rapp.Label1.Text)
+        writer.WriteLine(rapp.Label2.Text)
+        writer.WriteLine(rapp.Label3.Text)
+        writer.WriteLine(rapp.Label4.Text)
+        writer.WriteLine(rapp.Label5.Text)
+        writer.WriteLine(rapp.Label6.Text)
+        writer.WriteLine(rapp.Label7.Text)
+        writer.WriteLine(rapp.Label8.Text)
+        writer.WriteLine(rapp.Label9.Text)
+        writer.WriteLine(rapp.Label10.Text)
+        writer.WriteLine(rapp.Label12.Text & " : " & rapp.TextBox2.Text)
+        writer.WriteLine(rapp.Label13.Text & " : " & rapp.TextBox3.Text)
+        writer.WriteLine(rapp.Label14.Text & " : " & rapp.TextBox1.Text)
+        writer.Close()
+        writer = Nothing
     End Sub
 
     ''' <summary>

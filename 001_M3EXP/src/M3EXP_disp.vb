@@ -6,7 +6,7 @@ Partial Public Class M3EXP
     Inherits System.Windows.Forms.Form
 #Region " Variables "
 #End Region
-    Private Sub CheckBox6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles connect.CheckedChanged
+    Private Sub connect_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles connect.CheckedChanged
         ' Any error jumps to the end, which shows it and unchecks connect again.
         On Error GoTo 1
         Dim CONTEGGIO As Integer
@@ -49,7 +49,7 @@ Partial Public Class M3EXP
         Else
             Timer1.Enabled = False
             CensVel.Enabled = False
-            ToolStripStatusLabel1.Value = 0
+            FrameProgressBar.Value = 0
             Monitors(False)
             INTMON.Text = Languages.GetWord("Disconnected")
             INTMON.Tag = "Disconnected"
@@ -75,7 +75,7 @@ Partial Public Class M3EXP
             contagiri.Needle.Value = DataMonitorForm.RPM / 100
             RpmLabel.Text = DataMonitorForm.RPM
             Label10.Text = DataMonitorForm.RPM
-            Label13.Text = Format(DataMonitorForm.PetrolInjectionTemp, "0.0")
+            Label13.Text = Format(DataMonitorForm.PetrolInjectionTime, "0.0")
             Dim mybarvalue As Integer
             Try
                 ' The slider shows GasTrim negated in tenths, so 1.5 maps to -15. Out-of-range
@@ -93,8 +93,8 @@ Partial Public Class M3EXP
             Catch ex As Exception
             End Try
             If CheckBox9.Checked Then
-                manometro_map.Needle.Value = Convert.ToDouble(DataMonitorForm.MapVoltage)
-                MapPressureLabel.Text = Format(DataMonitorForm.MapVoltage, "0.00") & " Bar"
+                manometro_map.Needle.Value = Convert.ToDouble(DataMonitorForm.MapPressure)
+                MapPressureLabel.Text = Format(DataMonitorForm.MapPressure, "0.00") & " Bar"
             End If
             If CheckBox10.Checked Then
                 manometro_gas.Needle.Value = Convert.ToDouble(DataMonitorForm.Pgas)
@@ -110,9 +110,9 @@ Partial Public Class M3EXP
                 etgas.Text = DataMonitorForm.GasTemperature & "°C"
             End If
             If CheckBox12.Checked Then chart1_ref()
-            Labeltpet.Text = Format(DataMonitorForm.PetrolInjectionTemp, "0.0")
+            Labeltpet.Text = Format(DataMonitorForm.PetrolInjectionTime, "0.0")
             If DataMonitorForm.ExpectGpls Then
-                Labeltgas.Text = Format(DataMonitorForm.GasInjectionTemp, "0.0")
+                Labeltgas.Text = Format(DataMonitorForm.GasInjectionTime, "0.0")
                 Label19.Text = Format(DataMonitorForm.GasTrim, "0.0")
                 Label20.Text = Format(DataMonitorForm.GasTrim, "0.0")
                 Label19.BackColor = DispLightColor
@@ -159,12 +159,12 @@ Partial Public Class M3EXP
         Dim idx As Short
         Try
             ritardo = 2
-            tpetVal = DataMonitorForm.PetrolInjectionTemp * 10
-            tgasval = DataMonitorForm.GasInjectionTemp * 10
+            tpetVal = DataMonitorForm.PetrolInjectionTime * 10
+            tgasval = DataMonitorForm.GasInjectionTime * 10
             sezione = Chart1.NValues
             Dim sezjet As Integer, sezpet As Short
-            ' TjPet is in milliseconds, so tpetVal is in tenths. For example, 3.5 ms gives 35, and
-            ' 35 / 2 gives 17.5, which rounds to a pulse 18 points wide.
+            ' PetrolInjectionTime is in milliseconds, so tpetVal is in tenths. For example, 3.5 ms
+            ' gives 35, and 35 / 2 gives 17.5, which rounds to a pulse 18 points wide.
             sezpet = tpetVal / ritardo
 
             Dim rpms As Integer
