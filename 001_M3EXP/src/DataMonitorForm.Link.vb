@@ -25,9 +25,9 @@ Partial Class DataMonitorForm
             b = decim Mod 2
             decim = decim \ 2
             If b = 1 Then
-                CheckFlags(((p))) = True
+                CheckFlags(p) = True
             Else
-                CheckFlags(((p))) = False
+                CheckFlags(p) = False
             End If
             p = p + 1
         Loop While decim <> 0
@@ -130,9 +130,6 @@ Partial Class DataMonitorForm
             End If
             vcom(nport) = nconte
         Next
-        Try
-        Catch
-        End Try
         ' The first port that opens and has input within 50 ms is kept open and marked connected.
         For nport = 0 To PCports.ValueCount - 1   ' valore massimo = PCports.ValueCount - 1
             Try

@@ -11,8 +11,6 @@ Partial Friend Class DataMonitorForm
         ' target at 0 or unchanged instead of aborting the frame.
         On Error Resume Next
 
-        stf = StartFrameText.Text
-
         ' pdis stays True while the byte is handled; every path ends at L76, which clears it.
         pdis = True
 
@@ -158,8 +156,7 @@ L9:
 
         GoTo L76
 L12:
-        Dim ininta, i1, i5 As Integer
-        i5 = datatx.Text
+        Dim ininta, i1 As Integer
         Select Case AddressText.Text
 
 
@@ -468,9 +465,6 @@ L29:
 L33:
         GasTemperature = GetTemp(datatx.Text)
         GasTemperatureText.Text = GasTemperature
-        Dim TGas0 As Object
-
-        TGas0 = GetTemp(GasTemperature)
 
         GoTo L76
 
@@ -589,7 +583,7 @@ L45:
         ' Raw bytes outside 42 to 76 are ignored, and the previous reading stays on screen.
         If datatx.Text > 41 And datatx.Text < 77 Then
             M3EXP.Compressv = GetPressFromADCVal(datatx.Text)
-            M3EXP.compresst.Text = Format((M3EXP.Compressv), "0.0")
+            M3EXP.compresst.Text = Format(M3EXP.Compressv, "0.0")
         End If
 
         GoTo L76
@@ -599,7 +593,7 @@ L47:
         ' Raw bytes outside 25 to 59 are ignored, and the previous reading stays on screen.
         If datatx.Text > 24 And datatx.Text < 60 Then
             M3EXP.Comdepressv = GetPressFromADCVal(datatx.Text)
-            M3EXP.comdepresst.Text = Format((M3EXP.Comdepressv), "0.0")
+            M3EXP.comdepresst.Text = Format(M3EXP.Comdepressv, "0.0")
         End If
 
         GoTo L76

@@ -180,21 +180,17 @@ errore:
     End Sub
     Function aggiorna_utente() As String
         Dim k As Short = 0
-        Dim a As String = "SOFTWARE\250481"
-        Dim b As String = "username"
-        Dim stringa As String
         ' &H80000002 is the Windows HKEY_LOCAL_MACHINE root handle. Leading and trailing spaces
         ' are trimmed from the stored name.
-        stringa = Trim(PrendiStrRegistro(k, a, b, &H80000002))
-        aggiorna_utente = stringa
+        aggiorna_utente = Trim(PrendiStrRegistro(k, "SOFTWARE\250481", "username", &H80000002))
     End Function
     ''' <summary>
     ''' Per tick, turns the byte count gathered since the last tick into a rate. For example,
     ''' DataVX=24 shows 24*8*5 = 960 Bit/sec. DataVX is cleared after each tick.
     ''' </summary>
     Private Sub CensVel_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CensVel.Tick
-        FrameProgressBar.ToolTipText = CStr((DataVX * 8) * 5) & " Bit/sec"
-        IntSpeed = CStr((DataVX * 8) * 5) & " Bit/sec"
+        FrameProgressBar.ToolTipText = DataVX * 8 * 5 & " Bit/sec"
+        IntSpeed = DataVX * 8 * 5 & " Bit/sec"
         Dim failed, success, totalx As Integer
         ' Ticks with no data raise latenza. Ticks with data don't reset it, so connect is cleared
         ' on the fourth empty tick since the last time it was cleared. After clearing, the counter
@@ -227,8 +223,8 @@ errore:
         failed = CInt(FailedPack / (totalx / 100))
 
         ' Both packet counters restart every tick, so each percentage covers one tick only.
-        SuccessPack = "0"
-        FailedPack = "0"
+        SuccessPack = 0
+        FailedPack = 0
         If DataMonitorForm.IniettoreBenzina(0) Then
             Injector1Led.Image = My.Resources.led_piccolo_verde
         Else
@@ -556,7 +552,7 @@ Module Languages
             FS = Nothing
         Catch
         End Try
-        Return (worddest)
+        Return worddest
     End Function
 
     ''' <summary>
@@ -567,7 +563,7 @@ Module Languages
         Dim ctrlList As New ArrayList
         For Each ctrlChild As Control In ctrl.Controls
             ctrlList.Add(ctrlChild)
-            ctrlList.AddRange((GetChildControls(ctrlChild)))
+            ctrlList.AddRange(GetChildControls(ctrlChild))
         Next
         Return DirectCast(ctrlList.ToArray(GetType(Control)), Control())
     End Function

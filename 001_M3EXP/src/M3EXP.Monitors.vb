@@ -7,9 +7,8 @@ Partial Public Class M3EXP
     Inherits System.Windows.Forms.Form
 
     Public Sub chart2_ref()
-        Dim Butup As String
-        Dim Butdwn As String
-        Dim ebutdwn, ebutup As Object
+        Dim Lambda2Bar As String
+        Dim Lambda1Bar As String
 
         Dim i As Integer
 
@@ -92,35 +91,33 @@ Partial Public Class M3EXP
         End If
 
 
-        Butup = "[     ]"
+        Lambda2Bar = "[     ]"
 
-        Butdwn = "[     ]"
-        ebutdwn = DataMonitorForm.Lambda1
-        ebutup = DataMonitorForm.Lambda2
+        Lambda1Bar = "[     ]"
 
         ' The threshold step is LambdaMax * 200 mV; with LambdaMax 1 the marks are 0, 200, 400,
         ' 600 and 800 mV. Later lines override earlier ones, so the highest threshold passed sets
         ' the marker, and a reading of 0 or below leaves the bar empty.
-        If ebutdwn > ((M3EXP_core.LambdaMax / 0.005) * 0) Then Butdwn = "[" & ChrW(9617) & "    ]"
-        If ebutdwn > ((M3EXP_core.LambdaMax / 0.005) * 1) Then Butdwn = "[ " & ChrW(9617) & "   ]"
-        If ebutdwn > ((M3EXP_core.LambdaMax / 0.005) * 2) Then Butdwn = "[  " & ChrW(9617) & "  ]"
-        If ebutdwn > ((M3EXP_core.LambdaMax / 0.005) * 3) Then Butdwn = "[   " & ChrW(9617) & " ]"
-        If ebutdwn > ((M3EXP_core.LambdaMax / 0.005) * 4) Then Butdwn = "[    " & ChrW(9617) & "]"
+        If DataMonitorForm.Lambda1 > ((M3EXP_core.LambdaMax / 0.005) * 0) Then Lambda1Bar = "[" & ChrW(9617) & "    ]"
+        If DataMonitorForm.Lambda1 > ((M3EXP_core.LambdaMax / 0.005) * 1) Then Lambda1Bar = "[ " & ChrW(9617) & "   ]"
+        If DataMonitorForm.Lambda1 > ((M3EXP_core.LambdaMax / 0.005) * 2) Then Lambda1Bar = "[  " & ChrW(9617) & "  ]"
+        If DataMonitorForm.Lambda1 > ((M3EXP_core.LambdaMax / 0.005) * 3) Then Lambda1Bar = "[   " & ChrW(9617) & " ]"
+        If DataMonitorForm.Lambda1 > ((M3EXP_core.LambdaMax / 0.005) * 4) Then Lambda1Bar = "[    " & ChrW(9617) & "]"
 
-        If ebutup > ((M3EXP_core.LambdaMax / 0.005) * 0) Then Butup = "[" & ChrW(9617) & "    ]"
-        If ebutup > ((M3EXP_core.LambdaMax / 0.005) * 1) Then Butup = "[ " & ChrW(9617) & "   ]"
-        If ebutup > ((M3EXP_core.LambdaMax / 0.005) * 2) Then Butup = "[  " & ChrW(9617) & "  ]"
-        If ebutup > ((M3EXP_core.LambdaMax / 0.005) * 3) Then Butup = "[   " & ChrW(9617) & " ]"
-        If ebutup > ((M3EXP_core.LambdaMax / 0.005) * 4) Then Butup = "[    " & ChrW(9617) & "]"
+        If DataMonitorForm.Lambda2 > ((M3EXP_core.LambdaMax / 0.005) * 0) Then Lambda2Bar = "[" & ChrW(9617) & "    ]"
+        If DataMonitorForm.Lambda2 > ((M3EXP_core.LambdaMax / 0.005) * 1) Then Lambda2Bar = "[ " & ChrW(9617) & "   ]"
+        If DataMonitorForm.Lambda2 > ((M3EXP_core.LambdaMax / 0.005) * 2) Then Lambda2Bar = "[  " & ChrW(9617) & "  ]"
+        If DataMonitorForm.Lambda2 > ((M3EXP_core.LambdaMax / 0.005) * 3) Then Lambda2Bar = "[   " & ChrW(9617) & " ]"
+        If DataMonitorForm.Lambda2 > ((M3EXP_core.LambdaMax / 0.005) * 4) Then Lambda2Bar = "[    " & ChrW(9617) & "]"
 
 
-        Label7.Text = "O2 -1 " & Format(DataMonitorForm.Lambda1, "0000") & " mV " & Butdwn & ""
-        Label8.Text = "O2 -2 " & Format(DataMonitorForm.Lambda2, "0000") & " mV " & Butup & ""
+        Label7.Text = "O2 -1 " & Format(DataMonitorForm.Lambda1, "0000") & " mV " & Lambda1Bar & ""
+        Label8.Text = "O2 -2 " & Format(DataMonitorForm.Lambda2, "0000") & " mV " & Lambda2Bar & ""
 
         ' Above 1.3 V the lambda range widens to 5. Nothing here narrows it again, so the scale
         ' stays wide for later samples.
-        If (ebutdwn / 1000) > 1.3 Then M3EXP_core.LambdaMax = 5
-        If (ebutup / 1000) > 1.3 Then M3EXP_core.LambdaMax = 5
+        If (DataMonitorForm.Lambda1 / 1000) > 1.3 Then M3EXP_core.LambdaMax = 5
+        If (DataMonitorForm.Lambda2 / 1000) > 1.3 Then M3EXP_core.LambdaMax = 5
 
 
     End Sub
@@ -219,17 +216,17 @@ Partial Public Class M3EXP
         End If
 
 
-        ' Needle = Minimum + (Maximum - Minimum) * ticks / 100, e.g. range 0..8000 at 30 ticks
+        ' Needle = Minimum + (Maximum - Minimum) * _sweepPercent / 100, e.g. range 0..8000 at 30
         ' gives 2400.
-        manometro_gas.Needle.Value = CType(manometro_gas.Needle.Minimum + ((manometro_gas.Needle.Maximum - manometro_gas.Needle.Minimum) / 100 * _sweepPercent), Double)
+        manometro_gas.Needle.Value = manometro_gas.Needle.Minimum + ((manometro_gas.Needle.Maximum - manometro_gas.Needle.Minimum) / 100 * _sweepPercent)
 
-        Termometro_acqua.Needle.Value = CType(Termometro_acqua.Needle.Minimum + ((Termometro_acqua.Needle.Maximum - Termometro_acqua.Needle.Minimum) / 100 * _sweepPercent), Double)
+        Termometro_acqua.Needle.Value = Termometro_acqua.Needle.Minimum + ((Termometro_acqua.Needle.Maximum - Termometro_acqua.Needle.Minimum) / 100 * _sweepPercent)
 
-        termometro_gas.Needle.Value = CType(termometro_gas.Needle.Minimum + ((termometro_gas.Needle.Maximum - termometro_gas.Needle.Minimum) / 100 * _sweepPercent), Double)
+        termometro_gas.Needle.Value = termometro_gas.Needle.Minimum + ((termometro_gas.Needle.Maximum - termometro_gas.Needle.Minimum) / 100 * _sweepPercent)
 
-        contagiri.Needle.Value = CType(contagiri.Needle.Minimum + ((contagiri.Needle.Maximum - contagiri.Needle.Minimum) / 100 * _sweepPercent), Double)
+        contagiri.Needle.Value = contagiri.Needle.Minimum + ((contagiri.Needle.Maximum - contagiri.Needle.Minimum) / 100 * _sweepPercent)
 
-        manometro_map.Needle.Value = CType(manometro_map.Needle.Minimum + ((manometro_map.Needle.Maximum - manometro_map.Needle.Minimum) / 100 * _sweepPercent), Double)
+        manometro_map.Needle.Value = manometro_map.Needle.Minimum + ((manometro_map.Needle.Maximum - manometro_map.Needle.Minimum) / 100 * _sweepPercent)
 
     End Sub
     Sub Monitors(ByVal active As Boolean)

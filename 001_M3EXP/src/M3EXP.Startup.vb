@@ -22,8 +22,6 @@ Partial Public Class M3EXP
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' Components are released only on an explicit dispose, not from the finalizer; the base
-        ' call always runs.
         If disposing Then
             If Not (components Is Nothing) Then
                 components.Dispose()
@@ -47,19 +45,11 @@ Partial Public Class M3EXP
 
     Public idecu As String = "        "
 
-    ''' <summary>
-    ''' Built once along with this form, so every use shares the same monitor window.
-    ''' </summary>
-    Private ReportForm As New DataMonitorForm
-
     Private scanned As Boolean = False
 
     Public diagfile As String = "diagram.pdf"
     Public presfile As String = "presentation.swf"
 
-    ''' <summary>
-    ''' Visual Basic array bounds are upper indices, so these arrays hold 8, 6 and 16 characters.
-    ''' </summary>
     Public SernoChar(7) As Char
     Public InstdtChar(5) As Char
     Public InstllChar(15) As Char

@@ -29,8 +29,7 @@ Module M3EXP_core
         Try
             Dim Ctfile As String = My.Application.Info.DirectoryPath & "\" & LangDir
             Dim Dir() As String = IO.Directory.GetFiles(Ctfile, "*.dec_dict")
-            Dir = IO.Directory.GetFiles(Ctfile, "*.dec_dict")
-            Dim i, j, k, B As Integer, d As String
+            Dim j, k, B As Integer, d As String
             Dim fileN() As String
 
             ReDim fileN(Dir.Length - 1)
@@ -58,8 +57,7 @@ Module M3EXP_core
         Try
             Dim Ctfile As String = My.Application.Info.DirectoryPath & "\Diagrams"
             Dim Dir() As String = IO.Directory.GetFiles(Ctfile, "*.*")
-            Dir = IO.Directory.GetFiles(Ctfile, "*.*")
-            Dim i, j, k, B, m As Integer, d As String
+            Dim j, k, B As Integer, d As String
             ' There are only six slots, one for each label in aggiornaschemi. Fewer files leave
             ' Nothing entries, and files past the sixth are left out. A missing folder makes the
             ' Catch return Nothing.
@@ -88,7 +86,7 @@ Module M3EXP_core
     ''' </summary>
     Public Function GetADCValFromPress(ByVal press) As Integer
         Try
-            Dim V0, REF1, Vs, Vad, b As Object, k As Integer
+            Dim V0, REF1, Vs, Vad As Object, k As Integer
             k = press * 100
             ' Val reads the strings loaded from file with '.' as the decimal separator whatever
             ' the culture. A comma ends the number there.
@@ -111,7 +109,7 @@ Module M3EXP_core
     ''' of 0 or less gives 0.
     ''' </summary>
     Public Function GetPressFromADCVal(ByVal ADCVal As Integer)
-        Dim V0, REF1, Vs, Vad, b As Object
+        Dim V0, Vs, Vad, b As Object
 
         If ADCVal > 0 Then
             Vad = ADCVal * Vunit
@@ -153,8 +151,7 @@ Module M3EXP_core
         Dim Ctfile As String = My.Application.Info.DirectoryPath & "\" & SPDir
 
         Dim Dir() As String = IO.Directory.GetFiles(Ctfile, "*.dec_ps")
-        Dir = IO.Directory.GetFiles(Ctfile, "*.dec_ps")
-        Dim i, j, k, B As Integer, d As String
+        Dim j, k, B As Integer, d As String
         Dim fileN() As String
         ReDim fileN(Dir.Length - 1)
         B = 0
@@ -172,8 +169,7 @@ Module M3EXP_core
 
     End Function
     Public Sub ImpostaParametriSensorePressione(ByVal SPFileV As String)
-        Dim MyString As String, a As System.IO.StreamReader, Linea As String
-        Dim FileNamePathpret As String = ""
+        Dim MyString As String, a As System.IO.StreamReader
         Dim Settings(5) As String
 
         Settings(0) = My.Application.Info.DirectoryPath
@@ -211,8 +207,7 @@ Module M3EXP_core
         End Try
     End Sub
     Public Sub ImpostaParametriSensoreTemperatura(ByVal STFileV As String)
-        Dim MyString As String, a As System.IO.StreamReader, Linea As String
-        Dim FileNamePathpret As String = ""
+        Dim MyString As String, a As System.IO.StreamReader
         Dim Settings(5) As String
 
         Settings(0) = My.Application.Info.DirectoryPath
@@ -246,8 +241,7 @@ Module M3EXP_core
         End Try
     End Sub
     Public Sub ImpostaParametriManometri()
-        Dim MyString As String, a As System.IO.StreamReader, Linea As String
-        Dim FileNamePathpret As String = ""
+        Dim MyString As String, a As System.IO.StreamReader
         Dim FileNamePath As String
         FileNamePath = My.Application.Info.DirectoryPath & "\" & ToolsDir & "\" & "Tools" & ".dec_to"
         Try
@@ -335,7 +329,6 @@ Module M3EXP_core
     End Sub
     Public Sub CaricaIni()
         Dim MyString As String, a As System.IO.StreamReader
-        Dim FileNamePath As String = ""
         'individuazione del filename e del percorso da aprire
         Try
             a = New System.IO.StreamReader(My.Application.Info.DirectoryPath & "\init.ini")
@@ -408,7 +401,6 @@ Module M3EXP_core
     End Sub
     Public Sub CaricaDef()
         Dim MyString As String, a As System.IO.StreamReader
-        Dim FileNamePath As String = ""
         'individuazione del filename e del percorso da aprire
         Try
             a = New System.IO.StreamReader(My.Application.Info.DirectoryPath & "\defaults.def")
@@ -471,14 +463,6 @@ Module M3EXP_core
                 Languages.PressACommTest = M3EXP.Pacv
                 DataMonitorForm.ReadWait.Enabled = True
 
-
-                Dim tsw, tsc, pgas, pdgas, pac As Object
-                tsw = M3EXP.Tswap
-                tsc = M3EXP.Tcold
-                pgas = M3EXP.Compressv
-                pdgas = M3EXP.Comdepressv
-                pac = M3EXP.Pacv
-
             ' Any other step, 0 included, parks the cycle at 0. Nothing is queued until
             ' EepromUpDataCount is set to 1 again.
             Case Else
@@ -510,7 +494,6 @@ Module M3EXP_core
         Call usbyte()
         DataMonitorForm.EepromAddressText.Text = "16"
         DataMonitorForm.EepromDataText.Text = M3EXP.usst
-        Dim pp As Integer = CInt(DataMonitorForm.EepromDataText.Text)
 
         DataMonitorForm.EepromUpdateFlag.Checked = True
         DataMonitorForm.EepromUpDataCount.Text = "4"
@@ -520,8 +503,6 @@ Module M3EXP_core
     Public Sub pressup_tx()
         DataMonitorForm.EepromAddressText.Text = "17"
         Dim adc As Integer = GetADCValFromPress(M3EXP.compresst.Text)
-        Dim pressval
-        pressval = GetPressFromADCVal(adc)
         DataMonitorForm.EepromDataText.Text = adc
         DataMonitorForm.EepromUpdateFlag.Checked = True
         DataMonitorForm.EepromUpDataCount.Text = "5"
@@ -529,7 +510,6 @@ Module M3EXP_core
     Public Sub depressup_tx()
         DataMonitorForm.EepromAddressText.Text = "18"
         Dim adc As Integer = GetADCValFromPress(M3EXP.comdepresst.Text)
-        Dim pressval
         DataMonitorForm.EepromDataText.Text = adc
         DataMonitorForm.EepromUpdateFlag.Checked = True
         DataMonitorForm.EepromUpDataCount.Text = "6"
@@ -572,7 +552,7 @@ Module M3EXP_core
                         ' below, queue the next byte in EepromAddressText and EepromDataText while
                         ' OutputValueText still holds this data value.
                         DataMonitorForm.eeupstep.Text = "0"
-                        DataMonitorForm.EepromUpdateFlag.Checked = 0
+                        DataMonitorForm.EepromUpdateFlag.Checked = False
                     Case Else
                         DataMonitorForm.OutputValueText.Text = "12"
                 End Select
@@ -612,7 +592,7 @@ Module M3EXP_core
                 Case 2
                     Call data(Uploader.ecount)
                 Case 3
-                    Uploader.upldt.Enabled = 0
+                    Uploader.upldt.Enabled = False
 
             End Select
         End If
@@ -705,11 +685,11 @@ Module M3EXP_core
         ' Builds the user byte from weights: ssound 1, presscomm 2, deccomm 4, acommp 128, plus
         ' LscComboBox index 0 to 4 adding 64, 32, 16, 8 or 4. No selection adds nothing. With
         ' ssound and acommp on and index 1, the byte is 1 + 128 + 32 = 161.
-        M3EXP.usst = "0"
-        If M3EXP.ssound.Checked = 0 Then M3EXP.usst = M3EXP.usst Else M3EXP.usst = M3EXP.usst + 1
-        If M3EXP.presscomm.Checked = 0 Then M3EXP.usst = M3EXP.usst Else M3EXP.usst = M3EXP.usst + 2
-        If M3EXP.deccomm.Checked = 0 Then M3EXP.usst = M3EXP.usst Else M3EXP.usst = M3EXP.usst + 4
-        If M3EXP.acommp.Checked = 0 Then M3EXP.usst = M3EXP.usst Else M3EXP.usst = M3EXP.usst + 128
+        M3EXP.usst = 0
+        If M3EXP.ssound.Checked Then M3EXP.usst = M3EXP.usst + 1
+        If M3EXP.presscomm.Checked Then M3EXP.usst = M3EXP.usst + 2
+        If M3EXP.deccomm.Checked Then M3EXP.usst = M3EXP.usst + 4
+        If M3EXP.acommp.Checked Then M3EXP.usst = M3EXP.usst + 128
         Select Case M3EXP.LscComboBox.SelectedIndex
             Case 0
                 M3EXP.usst = M3EXP.usst + 64
@@ -777,7 +757,6 @@ Module M3EXP_core
 
         Dim k As Integer, l As Integer
         Dim linesPerPage As Integer = 0
-        Dim yPos As Integer = 0
         Dim linesPrinted As Integer = 0
         Dim Offset As Integer = 0
         Dim PaperHeight As Integer = 0
@@ -946,7 +925,6 @@ Module M3EXP_core
     Public Sub ConnectionLog()
         Dim l As System.IO.StreamWriter
 
-        Dim FileNamePath2 As String = ""
         If Not System.IO.Directory.Exists(My.Application.Info.DirectoryPath & "\Logs\" & "Connections\") Then
             MkDir(My.Application.Info.DirectoryPath & "\Logs\" & "Connections\")
         End If
@@ -977,7 +955,6 @@ Module M3EXP_core
     Public Sub DisConnectionLog()
         Dim l As System.IO.StreamWriter
 
-        Dim FileNamePath2 As String = ""
         If Not System.IO.Directory.Exists(My.Application.Info.DirectoryPath & "\Logs\" & "Connections\") Then
             MkDir(My.Application.Info.DirectoryPath & "\Logs\" & "Connections\")
         End If

@@ -14,7 +14,6 @@ Partial Public Class M3EXP
         regMan = Registry.LocalMachine.OpenSubKey("HARDWARE\DEVICEMAP\SERIALCOMM", False)
         Dim PortNumber As Integer
         Dim portN(20) As Integer
-        Dim PortType As String
         Dim PortName As String
 
         If connect.Checked Then
@@ -25,7 +24,6 @@ Partial Public Class M3EXP
                 For CONTEGGIO = 0 To regMan.ValueCount - 1 'legge numero porte disponibili in sistema
                     ' portN keeps the registry's value order so that it matches the port list.
                     ' Entry 0 of PortID is the AUTO choice, hence SelectedIndex - 1 below.
-                    PortType = Mid(regMan.GetValueNames()(CONTEGGIO), 9)
                     PortName = regMan.GetValue(regMan.GetValueNames()(CONTEGGIO))
                     ' The digits after "COM" give the port number, so "COM12" gives 12 and "COM3"
                     ' gives 3.
@@ -93,20 +91,20 @@ Partial Public Class M3EXP
             Catch ex As Exception
             End Try
             If CheckBox9.Checked Then
-                manometro_map.Needle.Value = Convert.ToDouble(DataMonitorForm.MapPressure)
+                manometro_map.Needle.Value = DataMonitorForm.MapPressure
                 MapPressureLabel.Text = Format(DataMonitorForm.MapPressure, "0.00") & " Bar"
             End If
             If CheckBox10.Checked Then
-                manometro_gas.Needle.Value = Convert.ToDouble(DataMonitorForm.Pgas)
+                manometro_gas.Needle.Value = DataMonitorForm.Pgas
                 epgas.Text = Format(DataMonitorForm.Pgas, "0.00") & " Bar"
             End If
 
             If CheckBox16.Checked Then
-                Termometro_acqua.Needle.Value = Convert.ToDouble(DataMonitorForm.WaterTemperature)
+                Termometro_acqua.Needle.Value = DataMonitorForm.WaterTemperature
                 etrid.Text = DataMonitorForm.WaterTemperature & "°C"
             End If
             If CheckBox15.Checked Then
-                termometro_gas.Needle.Value = Convert.ToDouble(DataMonitorForm.GasTemperature)
+                termometro_gas.Needle.Value = DataMonitorForm.GasTemperature
                 etgas.Text = DataMonitorForm.GasTemperature & "°C"
             End If
             If CheckBox12.Checked Then chart1_ref()

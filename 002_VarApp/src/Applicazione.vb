@@ -5,8 +5,6 @@ Partial Public Class Applicazione
     Inherits System.Windows.Forms.Form
 
     Public Sub New()
-        ' Field initializers run right after this call, so the identity values below are already
-        ' set when InitializeComponent runs.
         MyBase.New()
 
         'Chiamata richiesta da Progettazione Windows Form.
