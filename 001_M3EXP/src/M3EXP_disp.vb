@@ -4,8 +4,6 @@ Imports SoftwareFX.ChartFX
 Imports System.Threading
 Partial Public Class M3EXP
     Inherits System.Windows.Forms.Form
-#Region " Variables "
-#End Region
     Private Sub connect_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles connect.CheckedChanged
         ' Any error jumps to the end, which shows it and unchecks connect again.
         On Error GoTo 1
